@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits MaterialSkin.Controls.MaterialForm
+
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents TabPage10 As TabPage
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents DensType As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents DensNum As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents ResoX As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents ResoY As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents ChangeReso As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents RestoreReso As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents ChangeDens As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents RestoreDens As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents ReBoth As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents HideBoth As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents HideNav As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents HideSta As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents ExPkg As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents MaterialCard1 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents CheckButtonZEN As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonBAT As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonMOBILE As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonLOC As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents nfc As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckBox1 As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonWLAN As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonAIR As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonBT As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonear As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtoncast As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtonALARM As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents CheckButtontime As MaterialSkin.Controls.MaterialCheckbox
+    Friend WithEvents MaterialCard2 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents HideStaIco As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents IconMargin As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents MaterialButton3 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents Killx As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents StaIconNum2 As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents SwitchTheme As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialCard3 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents MaterialCard4 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents MaterialDivider6 As MaterialSkin.Controls.MaterialDivider
+    Friend WithEvents FontSlider As MaterialSkin.Controls.MaterialSlider
+    Friend WithEvents MaterialCard5 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents SysFontSlider As MaterialSkin.Controls.MaterialSlider
+    Friend WithEvents WinAnmiSlider As MaterialSkin.Controls.MaterialSlider
+    Friend WithEvents MaterialCard6 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents ProgAnmiSlider As MaterialSkin.Controls.MaterialSlider
+    Friend WithEvents DuraAnmiSlider As MaterialSkin.Controls.MaterialSlider
+    Friend WithEvents AutoLockScreen As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents LockScrDura As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents MaterialCard7 As MaterialSkin.Controls.MaterialCard
+End Class

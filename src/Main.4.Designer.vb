@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits MaterialSkin.Controls.MaterialForm
+
+    Friend WithEvents RecBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents PowerBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents FBBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents RebootBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton4 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton5 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialCard8 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents Card9 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents FileBat As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
+    Friend WithEvents Card10 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents ReFS As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents NewScript As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents SAR As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents AutoDelay As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents MaterialButton14 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialCard9 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents TimerBat As Timer
+    Friend WithEvents AllowDg As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents RePathOnPhone As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents SavaPath As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents DSPI As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents SaveDefPage As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialComboBox1 As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents MaterialCard10 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents ClearOutput As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents ClearInput As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents commandText As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents resultArea As TextBox
+    Friend WithEvents MaterialCard11 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents Label50 As Label
+    Friend WithEvents MaterialCard12 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents MaterialButton10 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents PushToPcDel As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents PushToPc As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents LogInfo As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents DownBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents ConnDevice As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents RefreshDevices As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton12 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents batSta As MaterialSkin.Controls.MaterialMultiLineTextBox
+    Friend WithEvents PhbUniApk As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialCard13 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents SetACCharge As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents SetUSBCharge As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents RestoreBat As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents SetWirelessCharge As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents SetNoCharge As MaterialSkin.Controls.MaterialSwitch
+End Class
