@@ -10,14 +10,6 @@ Imports Microsoft.VisualBasic.CompilerServices
 
 Partial Public Class Main
     Inherits MaterialForm
-#Region "取值"
-    Dim absPath As String = Application.StartupPath + "\ApkExt\"
-    Dim opa As Integer = My.Settings.windowOpc
-    Dim autoFill As Boolean = My.Settings.autoFill
-    Dim freshSpeed As Integer = My.Settings.freshCpuSpeed
-    Dim colorNum As Integer = 0
-#End Region
-
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -56,6 +48,7 @@ Partial Public Class Main
         xpkjWidth = 960
         Me.Height = 580
         Me.Width = 960
+        Opacity = opa
         ' This has to run before ConnDevice.Text is read below.
         Call CheckConnection(Me)
 
@@ -284,17 +277,19 @@ Partial Public Class Main
         End Try
         ' This notice is shown at most once. The flag is saved whether or not the brand matched.
         ' TimerDiag is stopped while the dialog is open.
-        If My.Settings.miSafeDebug = False Then
-            Dim isMi = SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
-            If isMi.Contains("Redmi") = True Or isMi.Contains("Xiaomi") = True Or isMi.Contains("BlackShark") = True Then
-                TimerDiag.Enabled = False
-                Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
-                n = 3
-                TimerDiag.Enabled = True
+        SyncLock Me
+            If My.Settings.miSafeDebug = False Then
+                Dim isMi = SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
+                If isMi.Contains("Redmi") = True Or isMi.Contains("Xiaomi") = True Or isMi.Contains("BlackShark") = True Then
+                    TimerDiag.Enabled = False
+                    Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
+                    n = 3
+                    TimerDiag.Enabled = True
+                End If
+                My.Settings.miSafeDebug = True
+                My.Settings.Save()
             End If
-            My.Settings.miSafeDebug = True
-            My.Settings.Save()
-        End If
+        End SyncLock
 
     End Sub
 

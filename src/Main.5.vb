@@ -160,7 +160,7 @@ Partial Public Class Main
             Dim cpuTmp As String = cpu(1) / 10
             Dim Bat = dtStr & "," & PowLevel & "," & cpuTmp & vbCrLf
             If RecordTemp.Checked Then
-                Dim cpuPower As String = Replace(runCmd.SC("adb shell dumpsys activity com.evmevio.powerdumper/.MainActivity power | findstr P="), "P=", "")
+                Dim cpuPower As String = Replace(runCmd.SC("adb shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
                 Bat = dtStr & "," & PowLevel & "," & cpuTmp & "," & Replace(cpuPower, "W", "")
             End If
             batSta.SelectedText = Bat
@@ -402,7 +402,6 @@ Partial Public Class Main
     End Sub
     Public Sub RunLABADB()
         Dim CheckIP As String = (Replace((Replace((Split((runCmd.SC("adb -s " & ConnDevice.Text & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet")), "/")(0)), "inet ", "")), " ", ""))
-        Dim CheckPort As String = Replace((Split(runCmd.SC(""), ":")(1)), " ", "")
         If runCmd.SC("adb tcpip 5555").Contains("restarting") Then
             If runCmd.SC("adb connect " & CheckIP).Contains("connected") Then
                 runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")

@@ -11,10 +11,6 @@ Imports Microsoft.VisualBasic.FileIO.FileSystem
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
 
-    Dim n As Integer
-    Dim defPage As Integer
-    Dim time As Integer
-
     'Windows 窗体设计器所必需的
 
     Private Sub TimerDiag_Tick(sender As Object, e As EventArgs) Handles TimerDiag.Tick
@@ -104,6 +100,7 @@ Partial Public Class Main
             opa += 0.1
         End If
         My.Settings.windowOpc = opa
+        Opacity = opa
         My.Settings.Save()
     End Sub
 
@@ -117,6 +114,7 @@ Partial Public Class Main
             opa -= 0.1
         End If
         My.Settings.windowOpc = opa
+        Opacity = opa
         My.Settings.Save()
     End Sub
 

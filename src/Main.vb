@@ -19,7 +19,7 @@ Partial Public Class Main
     '全局变量区
 
     Dim cpu() As String, Arr() As String, filePath() As String, battPer As String, over14 As String, apkPath As String,
-        serio As String, resu As String, absPath
+        serio As String, resu As String, absPath = Application.StartupPath + "\ApkExt\"
     ''' <summary>
     ''' freshSpeed and colorNum have no As clause and end the list, so they are Object and
     ''' late-bound, as absPath is in the statement above. In a VB Dim list, a name without As takes
@@ -28,9 +28,9 @@ Partial Public Class Main
     ''' and start at 0, False or Nothing, so inThisSelectedIndex starts False and each Integer
     ''' counter starts at 0.
     ''' </summary>
-    Dim opa As Double, autoFill As Object, inThisSelectedIndex As Boolean, iAT As Integer, n As Integer, defPage As Integer,
+    Dim opa As Double = My.Settings.windowOpc, autoFill As Object = My.Settings.autoFill, inThisSelectedIndex As Boolean, iAT As Integer, n As Integer, defPage As Integer,
         time As Integer, sec As Integer, min As Integer, hor As Integer, tempBat As Integer, xpkjWidth As Integer,
-        freshSpeed, colorNum
+        freshSpeed = My.Settings.freshCpuSpeed, colorNum = 0
 
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer

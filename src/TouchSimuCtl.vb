@@ -50,7 +50,7 @@ Public Class TouchSimuCtl
         ' TextBox3, TextBox2, TextBox5.
         Main.BatScript.SelectedText = "adb -s " & Main.ConnDevice.Text & " shell input swipe " & Me.TextBox1.Text & " " & TextBox4.Text & " " & TextBox3.Text & " " & TextBox2.Text & " " & TextBox5.Text & vbNewLine &
             "echo 从：" & Me.TextBox1.Text & " " & TextBox4.Text & " 滑动到 " & Me.TextBox3.Text & " " & TextBox2.Text & "，持续 " & TextBox5.Text & " 毫秒" & vbNewLine & vbNewLine
-        If Main.CheckBox1.Checked = True Then
+        If Main.AutoDelay.Checked = True Then
             Main.BatScript.SelectedText = "echo 延时1秒" & vbNewLine & "choice /t 1 /d y /n >nul " & vbNewLine & vbNewLine
         End If
         Me.Close()

@@ -40,7 +40,7 @@ Module runCmd
     Public Sub JumpWeb(ByVal url As String)
 
         Dim reValue As Long
-        reValue = ShellExecute(0, "open", url, 1, 1, 0)
+        Shell("cmd /c start " & url, vbHide)
     End Sub
     Public Sub InputKeyevent(ByVal adbCommand As System.String, ByVal device As System.String)
         '字符串相加符号是“&”

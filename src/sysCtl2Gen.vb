@@ -27,7 +27,7 @@ Public Class sysCtl2Gen
 
     Private Sub SaveOne_Click(sender As Object, e As EventArgs) Handles SaveOne.Click
         Main.BatScript.SelectedText = "adb -s " & Main.ConnDevice.Text & " shell input text " & """" & TextBox1.Text & """" & vbCrLf & "echo 发送字符：" & TextBox1.Text & vbCrLf & vbCrLf
-        If Main.CheckBox1.Checked = True Then
+        If Main.AutoDelay.Checked = True Then
             ' SelectedText leaves the caret after the text just inserted, so this pause lands
             ' after the text step. choice waits one second, takes the default Y, and its output is
             ' discarded.

@@ -1,0 +1,112 @@
+Imports System.Reflection
+Imports System.Threading
+Imports MaterialSkin.Controls
+Imports 搞机工具箱
+
+' Starts the program once, as its users start it: from its run folder, with the stand-ins in stubs/
+' on PATH and the phone stand-in on its own state folder. Main is the program's default instance
+' (the step dialogs write into it), shown on a UI thread of its own. Modal dialogs are answered by
+' Answer (OK unless a test says otherwise) and recorded in Dialogs.
+Public NotInheritable Class App
+    Public Shared ReadOnly State As String = Path.Combine(Path.GetTempPath(), "adb-stub-tests-" & Process.GetCurrentProcess().Id)
+    Public Shared ReadOnly Dialogs As New List(Of String)
+    Public Shared Answer As Func(Of String, DialogResult) = Function(title) DialogResult.OK
+    Private Shared _main As Main
+
+    Public Shared ReadOnly Property Main As Main
+        Get
+            SyncLock Dialogs
+                If _main Is Nothing Then Start()
+            End SyncLock
+            Return _main
+        End Get
+    End Property
+
+    Private Shared Sub Start()
+        Dim stubs = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(stubs, "stubs"))
+            stubs = Path.GetDirectoryName(stubs.TrimEnd("/"c))
+        Loop
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(stubs, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("ADB_STUB_STATE", State)
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        For Each d In {"Log", "Script", "ApkExt", "Screenshots"}
+            Directory.CreateDirectory(d)
+        Next
+        Global.搞机工具箱.My.MySettings.Default.Reset()
+        Dim ready As New ManualResetEvent(False)
+        Dim ui As New Thread(Sub()
+                                 _main = Global.搞机工具箱.My.MyProject.Forms.Main
+                                 AddHandler _main.Shown, Sub() ready.Set()
+                                 _main.Show()
+                                 Application.Run()
+                             End Sub) With {.IsBackground = True}
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        Dim answerer As New Thread(AddressOf AnswerDialogs) With {.IsBackground = True}
+        answerer.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Shared Sub AnswerDialogs()
+        Dim seen As New HashSet(Of Form)
+        Do
+            Thread.Sleep(50)
+            Try
+                For Each dlg In Application.OpenForms.OfType(Of MaterialDialog)().ToArray()
+                    If dlg.Visible AndAlso seen.Add(dlg) Then
+                        Dim text = dlg.Text & "|" & dlg.Controls.OfType(Of Label)().First().Text
+                        SyncLock Dialogs
+                            Dialogs.Add(text)
+                        End SyncLock
+                        Dim result = Answer(dlg.Text)
+                        dlg.BeginInvoke(Sub() dlg.DialogResult = result)
+                    End If
+                Next
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
+    End Sub
+
+    ' Runs on the UI thread and waits for it.
+    Public Shared Sub UI(action As Action)
+        Main.Invoke(action)
+    End Sub
+
+    Public Shared Function UI(Of T)(f As Func(Of T)) As T
+        Return CType(Main.Invoke(f), T)
+    End Function
+
+    ' Raises a control's event as the user would, through its protected On… method.
+    Public Shared Sub Raise(ctl As Control, name As String, Optional e As EventArgs = Nothing)
+        Dim m = ctl.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic)
+        UI(Sub() m.Invoke(ctl, {If(e, EventArgs.Empty)}))
+    End Sub
+
+    Public Shared Sub Click(ctl As Control)
+        Raise(ctl, "Click")
+    End Sub
+
+    Public Shared Sub MouseUp(ctl As Control, button As MouseButtons)
+        Raise(ctl, "MouseUp", New MouseEventArgs(button, 1, 0, 0, 0))
+    End Sub
+
+    Public Shared Sub ShowPage(index As Integer)
+        UI(Sub() Main.MaterialTabControl1.SelectedIndex = index)
+    End Sub
+
+    Public Shared Function WaitFor(cond As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
+        Dim until = Date.Now.AddMilliseconds(ms)
+        Do Until Date.Now > until
+            If UI(cond) Then Return True
+            Thread.Sleep(50)
+        Loop
+        Return False
+    End Function
+
+    Public Shared Function DialogsSince(count As Integer) As String()
+        SyncLock Dialogs
+            Return Dialogs.Skip(count).ToArray()
+        End SyncLock
+    End Function
+End Class
