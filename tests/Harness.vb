@@ -110,3 +110,37 @@ Public NotInheritable Class App
         End SyncLock
     End Function
 End Class
+
+' The phone stand-in's state, read and set as a test needs it.
+Public Module Phone
+    Private ReadOnly json As New Web.Script.Serialization.JavaScriptSerializer With {.MaxJsonLength = Integer.MaxValue}
+
+    Public ReadOnly Property Serial As String = "R5CT1234ABC"
+
+    ' Runs an adb command as the program does, through cmd.exe.
+    Public Function Adb(args As String) As String
+        Return runCmd.SC("adb " & args)
+    End Function
+
+    Public Function State() As Dictionary(Of String, Object)
+        Adb("-s " & Serial & " shell true")
+        Return json.Deserialize(Of Dictionary(Of String, Object))(File.ReadAllText(Path.Combine(App.State, "phone.json")))
+    End Function
+
+    Public Sub Edit(change As Action(Of Dictionary(Of String, Object)))
+        Dim d = State()
+        change(d)
+        File.WriteAllText(Path.Combine(App.State, "phone.json"), json.Serialize(d))
+    End Sub
+
+    ' A fresh phone, seeded on the next command.
+    Public Sub Reset()
+        If Directory.Exists(App.State) Then Directory.Delete(App.State, True)
+        Adb("devices")
+    End Sub
+
+    Public Function Lines(name As String) As String()
+        Dim p = Path.Combine(App.State, name)
+        Return If(File.Exists(p), File.ReadAllLines(p), {})
+    End Function
+End Module
