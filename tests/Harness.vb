@@ -30,8 +30,11 @@ Public NotInheritable Class App
         Environment.SetEnvironmentVariable("PATH", Path.Combine(stubs, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("ADB_STUB_STATE", State)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        ' The jobs write both beside the current folder and under Application.StartupPath, which in
+        ' the test host is the host's own folder.
         For Each d In {"Log", "Script", "ApkExt", "Screenshots"}
             Directory.CreateDirectory(d)
+            Directory.CreateDirectory(Path.Combine(Application.StartupPath, d))
         Next
         Global.搞机工具箱.My.MySettings.Default.Reset()
         Dim ready As New ManualResetEvent(False)
@@ -133,9 +136,11 @@ Public Module Phone
         File.WriteAllText(Path.Combine(App.State, "phone.json"), json.Serialize(d))
     End Sub
 
-    ' A fresh phone, seeded on the next command.
+    ' A fresh phone, seeded on the next command (the program's own calls go on meanwhile).
     Public Sub Reset()
-        If Directory.Exists(App.State) Then Directory.Delete(App.State, True)
+        For Each f In {"phone.json", "input.log", "opened.txt"}
+            File.Delete(Path.Combine(App.State, f))
+        Next
         Adb("devices")
     End Sub
 
