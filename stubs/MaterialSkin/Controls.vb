@@ -229,12 +229,14 @@ Namespace MaterialSkin.Controls
         End Sub
     End Class
 
+    ' A RichTextBox, as in the library: under Mono a TextBox moves its caret to the start when it
+    ' first gets the focus, so text added at the caret after a Focus() would land at the top.
     Public Class MaterialMultiLineTextBox
-        Inherits TextBox
+        Inherits RichTextBox
 
         Public Sub New()
             Multiline = True
-            ScrollBars = ScrollBars.Vertical
+            ScrollBars = RichTextBoxScrollBars.Vertical
         End Sub
 
         Public Property Depth As Integer
