@@ -90,16 +90,23 @@ Partial Public Class Main
         ' wm size takes WIDTHxHEIGHT, e.g. 1080 and 2400 give "1080x2400".
         runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size " & ResoX.Text & "x" & ResoY.Text)
         runCmd.SnackBar(Me, "修改完成！", 3000)
+        ' Reads density and resolution back, as ChangeDens does, so both labels follow.
+        Dim d As New Thread(Sub() GetDens())
+        d.Start()
     End Sub
 
     Private Sub RestoreDens_Click(sender As Object, e As EventArgs) Handles RestoreDens.Click
         runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density reset")
         runCmd.SnackBar(Me, "已恢复默认", 3000)
+        Dim d As New Thread(Sub() GetDens())
+        d.Start()
     End Sub
 
     Private Sub RestoreReso_Click(sender As Object, e As EventArgs) Handles RestoreReso.Click
         runCmd.SC("adb -s " & ConnDevice.Text & " shell wm size reset")
         runCmd.SnackBar(Me, "已恢复默认", 3000)
+        Dim d As New Thread(Sub() GetDens())
+        d.Start()
     End Sub
 
     Private Sub DensType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles DensType.SelectedIndexChanged
