@@ -229,7 +229,7 @@ Namespace MaterialSkin.Controls
         End Sub
     End Class
 
-    ' A RichTextBox, as in the library: under Mono a TextBox moves its caret to the start when it
+    ' A RichTextBox: under Mono a TextBox moves its caret to the start when it
     ' first gets the focus, so text added at the caret after a Focus() would land at the top.
     Public Class MaterialMultiLineTextBox
         Inherits RichTextBox
