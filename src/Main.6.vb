@@ -91,13 +91,13 @@ Partial Public Class Main
     End Sub
 
     Private Sub ChangeOpa_Click_1(sender As Object, e As EventArgs) Handles ChangeOpaPlus.Click
-        ' Steps of 0.1 are not exact, so the clamp to 1 and the disabling happen on the click
-        ' after the value reaches about 1.
+        ' Each step is rounded to one decimal, so from 0.3 seven clicks reach exactly 1; the
+        ' click after that clamps to 1 and disables the button.
         If opa >= 1 Then
             opa = 1
             ChangeOpaPlus.Enabled = False
         Else
-            opa += 0.1
+            opa = Math.Round(opa + 0.1, 1)
         End If
         My.Settings.windowOpc = opa
         Opacity = opa
@@ -105,13 +105,13 @@ Partial Public Class Main
     End Sub
 
     Private Sub ChangeOpaMinus_Click(sender As Object, e As EventArgs) Handles ChangeOpaMinus.Click
-        ' From 1, seven clicks bring the value to about 0.3. The eighth click clamps it to exactly
-        ' 0.3 and disables the button.
+        ' From 1, seven clicks bring the value to exactly 0.3. The eighth click clamps it to 0.3
+        ' and disables the button.
         If opa <= 0.3 Then
             opa = 0.3
             ChangeOpaMinus.Enabled = False
         Else
-            opa -= 0.1
+            opa = Math.Round(opa - 0.1, 1)
         End If
         My.Settings.windowOpc = opa
         Opacity = opa
