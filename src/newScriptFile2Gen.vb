@@ -18,12 +18,12 @@ rem ======= 请从以下位置开始编辑脚本 =======
 
 "
         Dim BatFile As String = Application.StartupPath & "\Script\" & TextBox1.Text & ".bat"
-        runCmd.Msgbox2(Me, "完成", "已在Script目录下保存了脚本！", "确定", False, "取消")
         ' An existing script is never overwritten, and the window stays open for another name.
         If IO.File.Exists(BatFile) Then
             runCmd.SnackBar(Me, "文件已存在！", 3000)
         Else
             IO.File.WriteAllText(BatFile, TextBox4.Text)
+            runCmd.Msgbox2(Me, "完成", "已在Script目录下保存了脚本！", "确定", False, "取消")
             Main.FileBat.Refresh()
             Me.Close()
         End If
