@@ -185,7 +185,7 @@ Partial Public Class Main
         Dim ErrCount As Integer = 0
         Dim FilesCount As Integer = SelectFiles.Length
         For Each selectedFile In SelectFiles
-            Dim file_name() = Split(selectedFile, "\")
+            Dim file_name() = Split(selectedFile, Path.DirectorySeparatorChar)
             ' The device-side name is the last segment of the local path, joined straight onto
             ' pushFilePath, so that setting needs its trailing slash.
             Dim SendFileResult As String = SC("adb -s " & ConnDevice.Text & " push """ & selectedFile & """ """ & My.Settings.pushFilePath & file_name(UBound(file_name)) & """")
@@ -350,7 +350,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ExtApk2_Click(sender As Object, e As EventArgs) Handles ExtApk.MouseWheel
         If SC("adb -s " & ConnDevice.Text & " shell cmd package install-existing " & pkg.Text).Contains("installed for user") Then
-            Msgbox2(Me, "完成", "已重新安装系统软件 " & pkg.Text, True, False, "取消")
+            Msgbox2(Me, "完成", "已重新安装系统软件 " & pkg.Text, "确定", False, "取消")
         End If
     End Sub
     Private Sub InfoApk_Click(sender As Object, e As EventArgs) Handles InfoApk.Click
