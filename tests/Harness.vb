@@ -36,7 +36,11 @@ Public NotInheritable Class App
             Directory.CreateDirectory(d)
             Directory.CreateDirectory(Path.Combine(Application.StartupPath, d))
         Next
-        Global.搞机工具箱.My.MySettings.Default.Reset()
+        ' Every setting at its default, whatever an earlier run saved (Reset keeps saved values under Mono).
+        Dim settings = Global.搞机工具箱.My.MySettings.Default
+        For Each p As Configuration.SettingsProperty In settings.Properties
+            settings(p.Name) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(CStr(p.DefaultValue))
+        Next
         Dim ready As New ManualResetEvent(False)
         Dim ui As New Thread(Sub()
                                  _main = Global.搞机工具箱.My.MyProject.Forms.Main
