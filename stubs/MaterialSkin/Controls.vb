@@ -37,6 +37,10 @@ Namespace MaterialSkin.Controls
             End Set
         End Property
 
+        ' The forms are laid out for their host's fonts, which Mono's fonts don't measure like, so the
+        ' designed sizes are kept: a form's AutoScaleMode is taken and not applied.
+        Public Shadows Property AutoScaleMode As AutoScaleMode
+
         Public Property Sizable As Boolean = True
         Public Property DrawerTabControl As MaterialTabControl
         Public Property DrawerAutoHide As Boolean
