@@ -20,12 +20,6 @@ Public Class AppPageTests
         Return m
     End Function
 
-    ' A fresh phone, seeded on the next command. Phone.Reset deletes the whole state folder, which
-    ' races with the adb calls the page's pollers make every second; dropping phone.json is atomic.
-    Private Shared Sub Reseed()
-        File.Delete(Path.Combine(App.State, "phone.json"))
-    End Sub
-
     Private Shared Function Pkg(name As String) As Object
         Return Phone.State()("packages")(name)
     End Function
@@ -139,7 +133,7 @@ Public Class AppPageTests
             Assert.Null(p("path"))
             Assert.Equal({"卸载(保留数据)", "com.example.notes"}, LastLog())
         Finally
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -150,7 +144,7 @@ Public Class AppPageTests
             Assert.False(Phone.State()("packages").ContainsKey("com.example.notes"))
             Assert.Equal({"卸载", "com.example.notes"}, LastLog())
         Finally
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -167,7 +161,7 @@ Public Class AppPageTests
             Assert.Equal({"卸载(系统软件)", name}, LastLog())
         Finally
             App.Answer = Function(title) DialogResult.OK
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -284,7 +278,7 @@ Public Class AppPageTests
             Assert.Equal(22, Pkg("com.example.demo")("targetSdk"))
         Finally
             App.UI(Sub() m.AllowDg.Checked = False)
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -304,7 +298,7 @@ Public Class AppPageTests
             Assert.Equal("hello phone", Phone.Adb(S & "cat " & there & "note.txt").TrimEnd())
             Assert.Equal("a,b", Phone.Adb(S & "cat " & there & "list.csv").TrimEnd())
         Finally
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -333,7 +327,7 @@ Public Class AppPageTests
             Assert.All(boxes, Sub(b) Assert.False(b.Checked, b.Name))
         Finally
             App.UI(Sub() m.ChooseAll.Checked = False)
-            Reseed()
+            Phone.Reset()
         End Try
     End Sub
 

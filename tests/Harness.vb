@@ -126,6 +126,7 @@ Public Module Phone
 
     ' Runs an adb command as the program does, through cmd.exe.
     Public Function Adb(args As String) As String
+        Dim started = App.Main ' puts the stand-ins on PATH
         Return runCmd.SC("adb " & args)
     End Function
 
