@@ -13,6 +13,7 @@ Public Class StartTests
         Dim asks = 0
         Try
             App.ShowPage(8)
+            HomeSteps.Settle()
             Phone.Edit(Sub(d) d("serials") = New Object() {})
             App.Answer = Function(title)
                              If title = "未检测到设备" AndAlso Interlocked.Increment(asks) >= 2 Then
