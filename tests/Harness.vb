@@ -42,17 +42,23 @@ Public NotInheritable Class App
             settings(p.Name) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(CStr(p.DefaultValue))
         Next
         Dim ready As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
-                                 _main = Global.搞机工具箱.My.MyProject.Forms.Main
-                                 AddHandler _main.Shown, Sub() ready.Set()
-                                 _main.Show()
+                                 Try
+                                     _main = Global.搞机工具箱.My.MyProject.Forms.Main
+                                     AddHandler _main.Shown, Sub() ready.Set()
+                                     _main.Show()
+                                 Catch ex As Exception
+                                     failure = ex
+                                     ready.Set()
+                                 End Try
                                  Application.Run()
                              End Sub) With {.IsBackground = True}
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
         Dim answerer As New Thread(AddressOf AnswerDialogs) With {.IsBackground = True}
         answerer.Start()
-        ready.WaitOne()
+        If Not ready.WaitOne(60000) OrElse failure IsNot Nothing Then Throw New Exception("The program did not start", failure)
     End Sub
 
     Private Shared Sub AnswerDialogs()
@@ -138,7 +144,10 @@ Public Module Phone
     Public Sub Edit(change As Action(Of Dictionary(Of String, Object)))
         Dim d = State()
         change(d)
-        File.WriteAllText(Path.Combine(App.State, "phone.json"), json.Serialize(d))
+        ' Written aside and renamed, so the program's own adb calls never read half a file.
+        Dim file = Path.Combine(App.State, "phone.json")
+        IO.File.WriteAllText(file & ".new", json.Serialize(d))
+        IO.File.Replace(file & ".new", file, Nothing)
     End Sub
 
     ' A fresh phone, seeded on the next command (the program's own calls go on meanwhile).

@@ -14,16 +14,6 @@ Friend Module HomeSteps
                                     Return th Is Nothing OrElse Not th.IsAlive
                                 End Function))
     End Sub
-
-    ' Phone.Reset deletes the state folder in place, and the program's own adb calls (CpuFresher polls
-    ' every second) seed it again meanwhile ("Directory not empty"): move it aside first, then seed.
-    Friend Sub ResetPhone()
-        Dim old = App.State & ".old"
-        If Directory.Exists(old) Then Directory.Delete(old, True)
-        Directory.Move(App.State, old)
-        Directory.Delete(old, True)
-        Phone.Adb("devices")
-    End Sub
 End Module
 
 ' 主页 (page 0): device facts, CPU clocks, device list, reboot modes, network debugging.
@@ -99,7 +89,7 @@ Public Class HomePageTests
             Assert.Equal("显示信息：1000x2000(400dpi)", m.resoLabel.Text)
             Assert.Equal("已开机：3天3时25分", m.startuplabel.Text)
         Finally
-            ResetPhone()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -144,7 +134,7 @@ Public Class HomePageTests
             Assert.Equal(want, App.UI(Function() Global.搞机工具箱.My.MyProject.Forms.LongMsgBox.LoadData.Text))
         Finally
             App.UI(Sub() Global.搞机工具箱.My.MyProject.Forms.LongMsgBox.Close())
-            ResetPhone()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -167,7 +157,7 @@ Public Class HomePageTests
             Assert.Contains("Pixel 7 Pro", m.modelLabel.Text)
         Finally
             Settle()
-            ResetPhone()
+            Phone.Reset()
             App.Click(m.RefreshDevices)
             Settle()
         End Try
@@ -202,7 +192,7 @@ Public Class HomePageTests
             Assert.Equal(0, CDbl(Phone.State()("boot_time")))
         Finally
             App.Answer = Function(title) DialogResult.OK
-            ResetPhone()
+            Phone.Reset()
         End Try
     End Sub
 
@@ -224,7 +214,7 @@ Public Class HomePageTests
             Assert.Contains(App.DialogsSince(before), Function(d) d.StartsWith("连接成功！|"))
         Finally
             Settle()
-            ResetPhone()
+            Phone.Reset()
             App.Click(m.RefreshDevices)
             Settle()
         End Try
