@@ -98,6 +98,7 @@ Partial Public Class Main
             ChangeOpaPlus.Enabled = False
         Else
             opa = Math.Round(opa + 0.1, 1)
+            ChangeOpaMinus.Enabled = True
         End If
         My.Settings.windowOpc = opa
         Opacity = opa
@@ -112,6 +113,7 @@ Partial Public Class Main
             ChangeOpaMinus.Enabled = False
         Else
             opa = Math.Round(opa - 0.1, 1)
+            ChangeOpaPlus.Enabled = True
         End If
         My.Settings.windowOpc = opa
         Opacity = opa

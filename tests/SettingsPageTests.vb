@@ -148,6 +148,12 @@ Public Class SettingsPageTests
                     Assert.Equal(Settings.windowOpc, m.Opacity, 6)
                 Next
                 Assert.False(button.Enabled)
+                ' A step back switches the button on again, and it steps back to the end.
+                Dim atEnd = Settings.windowOpc
+                App.Click(If(button Is m.ChangeOpaMinus, m.ChangeOpaPlus, m.ChangeOpaMinus))
+                Assert.True(button.Enabled)
+                App.Click(button)
+                Assert.Equal(atEnd, Settings.windowOpc)
             Next
             Assert.Equal(1.0, Settings.windowOpc)
         Finally
