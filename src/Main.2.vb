@@ -93,7 +93,7 @@ Partial Public Class Main
             t.Start()
         End If
 
-        Dim CpuFresh As New Thread(AddressOf CpuFresher)
+        Dim CpuFresh As New Thread(AddressOf CpuFresher) With {.IsBackground = True}
         CpuFresh.Start()
         FreshSpeedText.Text = freshSpeed
 
@@ -281,10 +281,10 @@ Partial Public Class Main
             If My.Settings.miSafeDebug = False Then
                 Dim isMi = SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
                 If isMi.Contains("Redmi") = True Or isMi.Contains("Xiaomi") = True Or isMi.Contains("BlackShark") = True Then
-                    TimerDiag.Enabled = False
+                    Invoke(Sub() TimerDiag.Enabled = False)
                     Msgbox2(Me, "小米手机注意事项", "MIUI或HyperOS系统还需打开USB调试（安全设置），USB安装，才可使用本工具全部功能！", "知道了", False, "取消")
                     n = 3
-                    TimerDiag.Enabled = True
+                    Invoke(Sub() TimerDiag.Enabled = True)
                 End If
                 My.Settings.miSafeDebug = True
                 My.Settings.Save()

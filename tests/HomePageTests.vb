@@ -93,15 +93,18 @@ Public Class HomePageTests
         End Try
     End Sub
 
-    ' A Xiaomi phone gets the notice once, although a refresh starts GetDeviceData twice at once.
+    ' A Xiaomi phone gets the notice once, although a refresh starts GetDeviceData twice at once;
+    ' TimerDiag goes on counting from 3, so the tenth-second notice follows it.
     <Fact>
-    Public Sub XiaomiNoticeShowsOnce()
+    Public Sub XiaomiNoticeShowsOnceAndTheTenthSecondNoticeFollows()
         Dim m = App.Main
         Dim before = App.Dialogs.Count
         Try
             App.ShowPage(0)
             SetProp("ro.product.brand", "Xiaomi")
             Global.搞机工具箱.My.MySettings.Default.miSafeDebug = False
+            App.UI(Sub() GetType(Main).GetField("n", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(m, 11))
+            Global.搞机工具箱.My.MySettings.Default.showAlwaysFreeDiag = True
             App.Click(m.RefreshDevices)
             Assert.True(App.WaitFor(Function() App.DialogsSince(before).Any(Function(d) d.StartsWith("小米手机注意事项|"))))
             Settle()
@@ -109,7 +112,10 @@ Public Class HomePageTests
             Assert.Contains("Xiaomi", m.brandlabel.Text)
             Assert.Single(App.DialogsSince(before).Where(Function(d) d.StartsWith("小米手机注意事项|")))
             Assert.True(Global.搞机工具箱.My.MySettings.Default.miSafeDebug)
+            Assert.True(App.WaitFor(Function() Not Global.搞机工具箱.My.MySettings.Default.showAlwaysFreeDiag, 20000))
+            Assert.StartsWith("本工具永久免费，谨防倒卖！|", App.DialogsSince(before).Last())
         Finally
+            Global.搞机工具箱.My.MySettings.Default.showAlwaysFreeDiag = False
             Global.搞机工具箱.My.MySettings.Default.miSafeDebug = True
             SetProp("ro.product.brand", "google")
         End Try
