@@ -182,8 +182,10 @@ Namespace MaterialSkin.Controls
             MyBase.OnDrawItem(e)
         End Sub
 
+        ' Every item is one line of ItemHeight (from the font, or as the designer sets it): Mono's drop-down
+        ' list sizes and scrolls itself by ItemHeight, so measured rows of another height would be cut off.
         Protected Overrides Sub OnMeasureItem(e As MeasureItemEventArgs)
-            e.ItemHeight = Font.Height + 8
+            e.ItemHeight = ItemHeight
             MyBase.OnMeasureItem(e)
         End Sub
     End Class
@@ -347,8 +349,10 @@ Namespace MaterialSkin.Controls
             StartPosition = FormStartPosition.CenterParent
             ShowInTaskbar = False
             Font = If(owner IsNot Nothing, owner.Font, Font)
-            Dim body As New Label With {.Text = text, .AutoSize = True, .MaximumSize = New Size(380, 0), .Location = New Point(16, 40)}
+            Dim body As New Label With {.Text = text, .Location = New Point(16, 40)}
             Controls.Add(body)
+            ' Sized for the text wrapped within 380 px: Mono's AutoSize doesn't wrap a line without blanks.
+            body.Size = body.GetPreferredSize(New Size(380, 0))
             Dim ok As New Button With {.Text = okText, .DialogResult = DialogResult.OK, .AutoSize = True}
             Controls.Add(ok)
             AcceptButton = ok
@@ -359,7 +363,7 @@ Namespace MaterialSkin.Controls
                 Me.CancelButton = cancel
                 buttons.Add(cancel)
             End If
-            Dim width = Math.Max(300, body.PreferredSize.Width + 32)
+            Dim width = Math.Max(300, body.Width + 32)
             Dim top = body.Bottom + 20
             Dim right = width - 16
             For Each b In buttons
