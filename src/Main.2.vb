@@ -3,6 +3,7 @@ Imports System.IO
 Imports System.Drawing.Imaging
 Imports MaterialSkin
 Imports System.Threading
+Imports System.Text.RegularExpressions
 Imports System.Media
 Imports 搞机工具箱.RunCmd
 Imports MaterialSkin.Controls
@@ -64,19 +65,19 @@ Partial Public Class Main
         Dim CDinfo As String
         Dim CDdevices As String()
         Infos = SC("adb devices")
-        ' The header must be removed before "device". Otherwise the header becomes "List of s
-        ' attached" and no longer matches. What remains is each serial followed by a tab.
+        ' Each line's state (device, unauthorized, offline) is cut from its tab to the line end.
+        ' What remains is each serial followed by a tab.
         Infos = Replace(Infos, "List of devices attached", "")
-        Infos = Replace(Infos, "device", "")
+        Infos = Regex.Replace(Infos, "\t[^\r\n]*", vbTab)
         Infos = Replace(Infos, vbCrLf, "")
 
         Dim p = Split(Infos, vbTab)
         Dim u As Integer = UBound(p)
 
-        CDinfo = Infos
-        ' The limit u is one less than the number of tab-separated pieces, so the empty piece
-        ' after the final tab is not added as a list entry. For "A" tab "B" tab, p has 3 items and
-        ' u is 2.
+        CDinfo = Infos.TrimEnd(vbTab)
+        ' The limit u is one less than the number of tab-separated pieces, which is the number of
+        ' serials; the final tab is trimmed first, so no entry keeps it. For "A" tab "B" tab, p has
+        ' 3 items, u is 2 and the entries are A and B.
         CDdevices = Split(CDinfo, vbTab, u)
 
         ConnDevice.DataSource = CDdevices
@@ -140,144 +141,147 @@ Partial Public Class Main
 
     End Sub
     Sub GetDeviceData()
-
-        '设置局域网调试按钮名称
-        If ConnDevice.Text.Contains(":") Or ConnDevice.Text.Contains("tcp") Then
-            LANDebug.Text = "断开"
-        Else
-            LANDebug.Text = "网络调试"
-        End If
-
-
-        '基础参数
-        brandlabel.Text = "品牌：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
-        modelLabel.Text = "型号：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.model")
-        odmLabel.Text = "代号：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.odm.name")
-
-        Try
-            Dim num As Object
-            num = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
-
-            ' API level 34 or higher adds the install flag stored in over14. If the SDK value is
-            ' not numeric, Int throws, the catch shows N/A, and over14 keeps its previous value.
-            If num > 33 Then
-                over14 = " --bypass-low-target-sdk-block "
-            Else
-                over14 = " "
-            End If
-
-            androidLabel.Text = "系统：" + "Android " + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.release"), vbCrLf, " ") + "(API" & num & ")"
-
-        Catch
-
-            androidLabel.Text = "系统：N/A"
-
-        End Try
-
-
-        Dim motherboard_id As String
-
-        motherboard_id = SC("adb -s " + ConnDevice.Text + " shell cat /sys/devices/soc0/serial_number")
-        If motherboard_id = "" Then
-            serialLabel.Text = "主板id：N/A"
-        Else
-            serialLabel.Text = "主板id：" + motherboard_id
-        End If
-
-        Try
-
-            cpu = Split(SC("adb -s " + ConnDevice.Text + " shell cat /proc/cpuinfo | findstr Hardware"), ":")
-
-            ' cpu(1) throws when there is no "Hardware" line. The catch then shows the machine
-            ' architecture instead of the platform.
-            socLabel.Text = "平台：" + cpu(1)
-        Catch
-            socLabel.Text = "系统架构：" + Replace(SC("adb -s " + ConnDevice.Text + " shell uname -m"), vbCrLf, "")
-        End Try
-        buildLabel.Text = "编译版本：" + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.fingerprint"), vbCrLf, " ")
-        Try
-            Dim uname As String = Replace(SC("adb -s " + ConnDevice.Text + " shell uname -r"), vbCrLf, "")
-            linuxLabel.Text = "内核版本：" + uname
-        Catch
-            linuxLabel.Text = "内核版本：N/A"
-        End Try
-        archLabel.Text = "CPU架构：" + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.cpu.abi"), vbCrLf, "")
-        Dim phDens As String
-        Try
-            Dim dens As String = SC("adb -s " + ConnDevice.Text + " shell wm density")
-            If dens.Contains("Override density") Then
-                ' Only the text after "Override density: " is kept, so the overridden value is
-                ' shown rather than the physical one.
-                phDens = Replace(Split(SC("adb -s " + ConnDevice.Text + " shell wm density"), "Override density: ")(1), vbCrLf, "")
-            Else
-                phDens = Replace(Replace(SC("adb -s " + ConnDevice.Text + " shell wm density"), "Physical density: ", ""), vbCrLf, "")
-            End If
-        Catch
-            phDens = "N/A"
-        End Try
-        Try
-            Dim reso As String = SC("adb -s " + ConnDevice.Text + " shell wm size")
-            If reso.Contains("Override size") Then
-                ' Index 1 is the text after "Override size: ", which is the active resolution.
-                Dim value() = Split(SC("adb -s " + ConnDevice.Text + " shell wm size"), "Override size: ")
-                resoLabel.Text = "显示信息：" + Replace(value(1), vbCrLf, "") + "(" + phDens + "dpi)"
-            Else
-                resoLabel.Text = "显示信息：" + Replace(Replace(SC("adb -s " + ConnDevice.Text + " shell wm size"), "Physical size: ", ""), vbCrLf, "") + "(" + phDens + "dpi)"
-            End If
-        Catch
-            resoLabel.Text = "显示信息：N/A"
-        End Try
-        Try
-            Dim rorr As String
-            rorr = SC("adb -s " + ConnDevice.Text + " shell ls /dev/block")
-            ' Any "sda" entry in /dev/block is taken to mean UFS. Everything else is reported as
-            ' eMMC.
-            If rorr.Contains("sda") Then
-                romLabel.Text = "闪存类型：UFS"
-            Else
-                romLabel.Text = "闪存类型：eMMC"
-            End If
-        Catch
-            romLabel.Text = "闪存类型：N/A"
-        End Try
-
-        Dim Time As String()
-        Try
-            Time = Split(SC("adb -s " + ConnDevice.Text + " shell cat /proc/uptime"), " ")
-            ' The first field of /proc/uptime is seconds since boot with a fraction. CInt rounds
-            ' it, so 12345.67 becomes 12346.
-            startuplabel.Text = "已开机：" + GetTime(CStr(CInt(Time(0))))
-        Catch
-            startuplabel.Text = "已开机：N/A"
-        End Try
-
-        Try
-            '获取电量,电压，温度
-            Dim bat As String = CStr(CInt(SC("adb -s " + ConnDevice.Text + " shell dumpsys battery get level")))
-            Dim voltageAll As String = SC("adb -s " + ConnDevice.Text + " shell dumpsys battery | findstr voltage:")
-            Dim a() = Split(voltageAll, "voltage: ")
-            Dim voltage As String
-            If voltageAll.Contains("Max charging voltage:") Then
-                ' When "Max charging voltage:" is present, splitting on "voltage: " puts that
-                ' value at index 1 and the battery voltage at index 2. The value is in millivolts,
-                ' so 4321 becomes 4.321 V.
-                voltage = Replace(a(2), "voltage:", "") / 1000
-            Else
-                voltage = Replace(a(1), "voltage:", "") / 1000
-            End If
-
-            cpu = Split(SC("adb -s " + ConnDevice.Text + " shell dumpsys battery | findstr temp"), "temperature:")
-            ' The temperature is reported in tenths of a degree, so 312 becomes 31.2 ℃.
-            Dim temp As String = cpu(1) / 10
-
-            batLabel.Text = "电池信息：" + bat + "%  " + voltage + "V  " + temp + "℃"
-
-        Catch
-            batLabel.Text = "电池信息：N/A"
-        End Try
-        ' This notice is shown at most once. The flag is saved whether or not the brand matched.
-        ' TimerDiag is stopped while the dialog is open.
+        ' One load at a time: a load started while another runs (page 0 chosen again, another
+        ' device chosen, the list refreshed) waits for it, so the labels end with the last one's
+        ' facts. cpu is this load's own, not the field that the battery recording uses.
         SyncLock Me
+            Dim cpu() As String
+            '设置局域网调试按钮名称
+            If ConnDevice.Text.Contains(":") Or ConnDevice.Text.Contains("tcp") Then
+                LANDebug.Text = "断开"
+            Else
+                LANDebug.Text = "网络调试"
+            End If
+
+
+            '基础参数
+            brandlabel.Text = "品牌：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
+            modelLabel.Text = "型号：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.model")
+            odmLabel.Text = "代号：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.odm.name")
+
+            Try
+                Dim num As Object
+                num = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
+
+                ' API level 34 or higher adds the install flag stored in over14. If the SDK value is
+                ' not numeric, Int throws, the catch shows N/A, and over14 keeps its previous value.
+                If num > 33 Then
+                    over14 = " --bypass-low-target-sdk-block "
+                Else
+                    over14 = " "
+                End If
+
+                androidLabel.Text = "系统：" + "Android " + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.release"), vbCrLf, " ") + "(API" & num & ")"
+
+            Catch
+
+                androidLabel.Text = "系统：N/A"
+
+            End Try
+
+
+            Dim motherboard_id As String
+
+            motherboard_id = SC("adb -s " + ConnDevice.Text + " shell cat /sys/devices/soc0/serial_number")
+            If motherboard_id = "" Then
+                serialLabel.Text = "主板id：N/A"
+            Else
+                serialLabel.Text = "主板id：" + motherboard_id
+            End If
+
+            Try
+
+                cpu = Split(SC("adb -s " + ConnDevice.Text + " shell cat /proc/cpuinfo | findstr Hardware"), ":")
+
+                ' cpu(1) throws when there is no "Hardware" line. The catch then shows the machine
+                ' architecture instead of the platform.
+                socLabel.Text = "平台：" + cpu(1)
+            Catch
+                socLabel.Text = "系统架构：" + Replace(SC("adb -s " + ConnDevice.Text + " shell uname -m"), vbCrLf, "")
+            End Try
+            buildLabel.Text = "编译版本：" + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.fingerprint"), vbCrLf, " ")
+            Try
+                Dim uname As String = Replace(SC("adb -s " + ConnDevice.Text + " shell uname -r"), vbCrLf, "")
+                linuxLabel.Text = "内核版本：" + uname
+            Catch
+                linuxLabel.Text = "内核版本：N/A"
+            End Try
+            archLabel.Text = "CPU架构：" + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.cpu.abi"), vbCrLf, "")
+            Dim phDens As String
+            Try
+                Dim dens As String = SC("adb -s " + ConnDevice.Text + " shell wm density")
+                If dens.Contains("Override density") Then
+                    ' Only the text after "Override density: " is kept, so the overridden value is
+                    ' shown rather than the physical one.
+                    phDens = Replace(Split(SC("adb -s " + ConnDevice.Text + " shell wm density"), "Override density: ")(1), vbCrLf, "")
+                Else
+                    phDens = Replace(Replace(SC("adb -s " + ConnDevice.Text + " shell wm density"), "Physical density: ", ""), vbCrLf, "")
+                End If
+            Catch
+                phDens = "N/A"
+            End Try
+            Try
+                Dim reso As String = SC("adb -s " + ConnDevice.Text + " shell wm size")
+                If reso.Contains("Override size") Then
+                    ' Index 1 is the text after "Override size: ", which is the active resolution.
+                    Dim value() = Split(SC("adb -s " + ConnDevice.Text + " shell wm size"), "Override size: ")
+                    resoLabel.Text = "显示信息：" + Replace(value(1), vbCrLf, "") + "(" + phDens + "dpi)"
+                Else
+                    resoLabel.Text = "显示信息：" + Replace(Replace(SC("adb -s " + ConnDevice.Text + " shell wm size"), "Physical size: ", ""), vbCrLf, "") + "(" + phDens + "dpi)"
+                End If
+            Catch
+                resoLabel.Text = "显示信息：N/A"
+            End Try
+            Try
+                Dim rorr As String
+                rorr = SC("adb -s " + ConnDevice.Text + " shell ls /dev/block")
+                ' Any "sda" entry in /dev/block is taken to mean UFS. Everything else is reported as
+                ' eMMC.
+                If rorr.Contains("sda") Then
+                    romLabel.Text = "闪存类型：UFS"
+                Else
+                    romLabel.Text = "闪存类型：eMMC"
+                End If
+            Catch
+                romLabel.Text = "闪存类型：N/A"
+            End Try
+
+            Dim Time As String()
+            Try
+                Time = Split(SC("adb -s " + ConnDevice.Text + " shell cat /proc/uptime"), " ")
+                ' The first field of /proc/uptime is seconds since boot with a fraction. CInt rounds
+                ' it, so 12345.67 becomes 12346.
+                startuplabel.Text = "已开机：" + GetTime(CStr(CInt(Time(0))))
+            Catch
+                startuplabel.Text = "已开机：N/A"
+            End Try
+
+            Try
+                '获取电量,电压，温度
+                Dim bat As String = CStr(CInt(SC("adb -s " + ConnDevice.Text + " shell dumpsys battery get level")))
+                Dim voltageAll As String = SC("adb -s " + ConnDevice.Text + " shell dumpsys battery | findstr voltage:")
+                Dim a() = Split(voltageAll, "voltage: ")
+                Dim voltage As String
+                If voltageAll.Contains("Max charging voltage:") Then
+                    ' When "Max charging voltage:" is present, splitting on "voltage: " puts that
+                    ' value at index 1 and the battery voltage at index 2. The value is in millivolts,
+                    ' so 4321 becomes 4.321 V.
+                    voltage = Replace(a(2), "voltage:", "") / 1000
+                Else
+                    voltage = Replace(a(1), "voltage:", "") / 1000
+                End If
+
+                cpu = Split(SC("adb -s " + ConnDevice.Text + " shell dumpsys battery | findstr temp"), "temperature:")
+                ' The temperature is reported in tenths of a degree, so 312 becomes 31.2 ℃.
+                Dim temp As String = cpu(1) / 10
+
+                batLabel.Text = "电池信息：" + bat + "%  " + voltage + "V  " + temp + "℃"
+
+            Catch
+                batLabel.Text = "电池信息：N/A"
+            End Try
+            ' This notice is shown at most once. The flag is saved whether or not the brand matched.
+            ' TimerDiag is stopped while the dialog is open.
             If My.Settings.miSafeDebug = False Then
                 Dim isMi = SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.brand")
                 If isMi.Contains("Redmi") = True Or isMi.Contains("Xiaomi") = True Or isMi.Contains("BlackShark") = True Then

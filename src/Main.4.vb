@@ -425,9 +425,9 @@ Partial Public Class Main
                 runCmd.Msgbox2(Me, "?????", "开尔文的棺材板压不住了！", "确定", False, "取消")
                 Exit Sub
             End If
-            ' The battery service takes temperature in tenths of a degree, e.g. 36.5 ℃ is sent as
-            ' 365.
-            runCmd.SC("adb -s " & ConnDevice.Text & " shell" & " dumpsys battery set temp " & TempNum * 10)
+            ' The battery service takes a whole number of tenths of a degree, e.g. 36.5 ℃ is sent as
+            ' 365 and 36.55 ℃ as 366.
+            runCmd.SC("adb -s " & ConnDevice.Text & " shell" & " dumpsys battery set temp " & CInt(TempNum * 10))
             runCmd.SnackBar(Me, "已修改温度为 " & TempNum & "℃", 3000)
         End If
     End Sub

@@ -33,6 +33,10 @@ Partial Public Class Main
     '一般设置
     '自动锁屏时间设置
     Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
+        If Not IsNumeric(LockScrDura.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "锁屏时间必须是数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         Dim AskDura As String = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
         If AskDura = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put system screen_off_timeout " & LockScrDura.Text * 1000)
@@ -160,7 +164,7 @@ Partial Public Class Main
             Dim cpuTmp As String = cpu(1) / 10
             Dim Bat = dtStr & "," & PowLevel & "," & cpuTmp & vbCrLf
             If RecordTemp.Checked Then
-                Dim cpuPower As String = Replace(runCmd.SC("adb shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
+                Dim cpuPower As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
                 Bat = dtStr & "," & PowLevel & "," & cpuTmp & "," & Replace(cpuPower, "W", "")
             End If
             batSta.SelectedText = Bat
@@ -224,6 +228,7 @@ Partial Public Class Main
                 If Not commandText.Text.StartsWith("adb") Then
                     Dim AskError = runCmd.Msgbox2(Me, "ERROR", "非ADB命令！", "确定", False, "取消")
                     If AskError = "OK" Then commandText.Text = ""
+                    Exit Sub
                 End If
                 resultArea.SelectedText = "[SED]:" & vbCrLf & commandText.Text & vbCrLf
                 resultArea.SelectedText = "[RTN]:" & vbCrLf & runCmd.SC(commandText.Text) & vbCrLf
@@ -398,18 +403,24 @@ Partial Public Class Main
         LANDebug.Text = "连接中..."
         Dim onRefreshThread As New Thread(AddressOf RunLABADB)
         onRefreshThread.Start()
-        LANDebug.Text = "网络调试"
     End Sub
+    ' Runs on its own thread: the adb calls stay here, and each read or change of a control goes to
+    ' the window's thread through Invoke. "连接中..." stays until the work ends, unless the device
+    ' list reloaded after a connection has set the button already.
     Public Sub RunLABADB()
-        Dim CheckIP As String = (Replace((Replace((Split((runCmd.SC("adb -s " & ConnDevice.Text & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet")), "/")(0)), "inet ", "")), " ", ""))
-        If runCmd.SC("adb tcpip 5555").Contains("restarting") Then
+        Dim device As String = Invoke(Function() ConnDevice.Text)
+        Dim CheckIP As String = (Replace((Replace((Split((runCmd.SC("adb -s " & device & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet")), "/")(0)), "inet ", "")), " ", ""))
+        If runCmd.SC("adb -s " & device & " tcpip 5555").Contains("restarting") Then
             If runCmd.SC("adb connect " & CheckIP).Contains("connected") Then
-                runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")
-                RefreshDevices.PerformClick()
+                Invoke(Sub()
+                           runCmd.Msgbox2(Me, "连接成功！", "请在列表内选择网络设备，连接后即可断开数据线！", "确定", False, "确定")
+                           RefreshDevices.PerformClick()
+                       End Sub)
             Else
-                runCmd.Msgbox2(Me, "连接失败！", "手机与电脑必须处于同一局域网，请检查网络设置！", "确定", False, "确定")
+                Invoke(Sub() runCmd.Msgbox2(Me, "连接失败！", "手机与电脑必须处于同一局域网，请检查网络设置！", "确定", False, "确定"))
             End If
         End If
+        Invoke(Sub() If LANDebug.Text = "连接中..." Then LANDebug.Text = "网络调试")
     End Sub
     Private Sub ConnText_Click(sender As Object, e As EventArgs)
     End Sub

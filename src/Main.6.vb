@@ -4,6 +4,7 @@ Imports System.Net.FtpWebRequest
 Imports System.ComponentModel
 Imports Microsoft.Win32
 Imports System.Threading
+Imports System.Text.RegularExpressions
 Imports Microsoft.VisualBasic.Devices
 Imports Microsoft.VisualBasic.FileIO.FileSystem
 
@@ -54,9 +55,13 @@ Partial Public Class Main
         Loop
     End Sub
     Private Sub FreshSpeedbtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
-        ' The text is converted to a number for this comparison, so non-numeric input throws here.
+        ' An empty or non-numeric box, as cancelling leaves it, is refused before the comparison.
         ' Values under 1000 ms need confirmation, and cancelling clears the box and keeps the
         ' previous speed.
+        If Not IsNumeric(FreshSpeedText.Text) Then
+            Msgbox2(Me, "ERROR", "刷新时间必须是数字！", "确定", False, "取消")
+            Return
+        End If
         If FreshSpeedText.Text < 1000 Then
             If Msgbox2(Me, "警告", "刷新率太高会增加额外CPU负载，影响结果准确性", "继续设置", True, "放弃") = "Cancel" Then
                 FreshSpeedText.Text = ""
@@ -197,7 +202,7 @@ Partial Public Class Main
             End If
             ' Force-stopping first makes the start below launch the app fresh.
             SC("adb -s " & ConnDevice.Text & " shell am force-stop com.example.powerdumper")
-            SC("adb shell am start -n com.example.powerdumper/.MainActivity")
+            SC("adb -s " & ConnDevice.Text & " shell am start -n com.example.powerdumper/.MainActivity")
             SnackBar(Me, "已启动《功率计》App，可锁屏后自动读取功率", 3000)
             MaterialLabel16.Text = ("时间, 电量, 温度, 功率")
         Else
@@ -277,7 +282,7 @@ Partial Public Class Main
             Dim batRecord As String = "00:00:00," & CInt(batnow) & "," & tempnow & vbCrLf
             If RecordTemp.Checked Then
                 ' The power value is logged with its "P=" prefix and "W" unit removed.
-                Dim powerd As String = Replace(SC("adb shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
+                Dim powerd As String = Replace(SC("adb -s " & ConnDevice.Text & " shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
                 batRecord = "00:00:00," & CInt(batnow) & "," & tempnow & "," & Replace(powerd, "W", "")
             End If
             ' SelectedText inserts at the caret, which follows the text that was cleared above.
@@ -308,16 +313,14 @@ Partial Public Class Main
         CheckConnection(Me)
         If CurrentMode() = "adb" Then
             Dim RawDevicesList As String
-            ' Strips the header, every "device" state word and all line breaks, then splits on
-            ' tabs. With Option Compare Text, Replace matches case-insensitively. For example,
-            ' "List of devices attached\r\nSERIAL1\tdevice\r\nSERIAL2\tdevice\r\n" becomes
-            ' "SERIAL1\tSERIAL2\t".
-            RawDevicesList = Replace(Replace(Replace(SC("adb devices"), "List of devices attached", ""), "device", ""), vbCrLf, "")
+            ' Strips the header, each line's state (from its tab to the line end) and all line
+            ' breaks, then splits on tabs. For example, "List of devices attached\r\n
+            ' SERIAL1\tdevice\r\nSERIAL2\tunauthorized\r\n" becomes "SERIAL1\tSERIAL2\t".
+            RawDevicesList = Replace(Regex.Replace(Replace(SC("adb devices"), "List of devices attached", ""), "\t[^\r\n]*", vbTab), vbCrLf, "")
             Dim uboundn As Integer = UBound(Split(RawDevicesList, vbTab))
-            ' The limit is the piece count minus one, so the empty piece after the trailing tab is
-            ' folded into the last entry instead of being listed. The example above gives two
-            ' entries, not three.
-            Dim DevicesList() As String = Split(RawDevicesList, vbTab, uboundn)
+            ' The limit is the piece count minus one, the number of serials, and the trailing tab
+            ' is trimmed first, so no entry keeps it. The example above gives two entries.
+            Dim DevicesList() As String = Split(RawDevicesList.TrimEnd(vbTab), vbTab, uboundn)
             ConnDevice.DataSource = DevicesList
         End If
         CheckForIllegalCrossThreadCalls = False
@@ -368,7 +371,9 @@ Partial Public Class Main
 
     Private Sub FileBat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FileBat.SelectedIndexChanged
         Dim FilePath As String = Application.StartupPath & "\Script" & "\" & FileBat.FileName
-        ' An unreadable file is ignored, and the editor and buttons keep their previous state.
+        ' A chosen file that cannot be read is reported, and so is not taken for the script still
+        ' shown; the editor and buttons keep their previous state. With no file chosen (the list
+        ' is being refreshed) nothing is said.
         Try
             BatScript.Text = IO.File.ReadAllText(FilePath)
             BatScript.Enabled = True
@@ -384,6 +389,7 @@ Partial Public Class Main
             BatScript.ScrollToCaret()
             BatScript.Focus()
         Catch
+            If FileBat.FileName <> "" Then Msgbox2(Me, "ERROR", "无法读取脚本 " & FileBat.FileName & "！", "确定", False, "取消")
         End Try
     End Sub
 

@@ -31,12 +31,12 @@ Module runCmd
         pRun.Close()
         Return strOutput
     End Function
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long,
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As IntPtr,
        ByVal lpOperation As String,
        ByVal lpFile As String,
        ByVal lpParameters As String,
        ByVal lpDirectory As String,
-       ByVal nShowCmd As Long) As Long
+       ByVal nShowCmd As Integer) As IntPtr
     Public Sub JumpWeb(ByVal url As String)
 
         Dim reValue As Long

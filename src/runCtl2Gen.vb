@@ -1,6 +1,10 @@
 Public Class runCtl2Gen
 
     Private Sub LoopOK_Click(sender As Object, e As EventArgs) Handles LoopOK.Click
+        If Not IsNumeric(TextBox2.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "循环次数必须是数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         ' The counter is raised before the test, so for 3 the exit is at 4 and the body runs 3
         ' times.
         Dim times As Integer = CInt(TextBox2.Text) + 1

@@ -16,12 +16,12 @@ Public Class sysCtl2Gen
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Main.BatScript.SelectedText = "adb reboot recovery" & vbCrLf & "echo 进入Recovery" & vbCrLf & vbCrLf
+        Main.BatScript.SelectedText = "adb -s " & Main.ConnDevice.Text & " reboot recovery" & vbCrLf & "echo 进入Recovery" & vbCrLf & vbCrLf
         Close()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Main.BatScript.SelectedText = "adb reboot fastboot" & vbCrLf & "echo 进入Fastboot" & vbCrLf & vbCrLf
+        Main.BatScript.SelectedText = "adb -s " & Main.ConnDevice.Text & " reboot fastboot" & vbCrLf & "echo 进入Fastboot" & vbCrLf & vbCrLf
         Close()
     End Sub
 

@@ -160,13 +160,15 @@ Public Class BatteryPageTests
     Public Sub RecordTempStartsThePowerAppAndEveryRowGetsThePower()
         Dim m = App.Main
         BatteryAdb("reset")
-        ' Network debugging set up, then the cable pulled: only the network serial is listed.
+        ' Network debugging set up with the cable still in: both serials are listed, and the
+        ' network one is chosen.
         Phone.Edit(Sub(d)
-                       d("serials") = New ArrayList From {"127.0.0.2:5555"}
+                       d("serials") = New ArrayList From {Phone.Serial, "127.0.0.2:5555"}
                        d("tcpip_port") = 5555
                    End Sub)
         Try
             App.Click(m.RefreshDevices)
+            App.UI(Sub() m.ConnDevice.SelectedIndex = 1)
             Assert.True(App.WaitFor(Function() m.ConnDevice.Text.Contains(":")))
             Enter()
             App.UI(Sub()

@@ -46,7 +46,7 @@ Public Class HomePageTests
         Dim m = App.Main
         Assert.True(App.WaitFor(Function() m.batLabel.Text.Contains("℃")))
         Settle()
-        Assert.Equal(Phone.Serial, m.ConnDevice.Text.Trim())
+        Assert.Equal(Phone.Serial, m.ConnDevice.Text)
         Dim s = Phone.State()
         Dim k = CType(s("kernel"), Dictionary(Of String, Object))
         Dim b = CType(s("battery"), Dictionary(Of String, Object))
@@ -144,19 +144,23 @@ Public Class HomePageTests
         End Try
     End Sub
 
-    ' 刷新 lists what adb lists; choosing an entry reloads its facts and names its model.
+    ' 刷新 lists the serials that adb lists, whatever their state, each whole; choosing an entry
+    ' reloads its facts and names its model.
     <Fact>
     Public Sub DeviceListFollowsAdbAndChoosingReloads()
         Dim m = App.Main
         Dim net = "127.0.0.2:5555"
         Try
             App.ShowPage(0)
-            Phone.Edit(Sub(d) d("serials") = New Object() {Phone.Serial, net})
+            Phone.Edit(Sub(d)
+                           d("serials") = New Object() {"0123UNAUTH", Phone.Serial, net}
+                           d("states") = New Dictionary(Of String, Object) From {{"0123UNAUTH", "unauthorized"}}
+                       End Sub)
             App.Click(m.RefreshDevices)
             Settle()
-            Assert.Equal({Phone.Serial, net}, App.UI(Function() m.ConnDevice.Items.Cast(Of Object).Select(Function(x) x.ToString().Trim()).ToArray()))
+            Assert.Equal({"0123UNAUTH", Phone.Serial, net}, App.UI(Function() m.ConnDevice.Items.Cast(Of Object).Select(Function(x) x.ToString()).ToArray()))
             SetProp("ro.product.model", "Pixel 7 Pro")
-            App.UI(Sub() m.ConnDevice.SelectedIndex = 1)
+            App.UI(Sub() m.ConnDevice.SelectedIndex = 2)
             Assert.Equal("设备信息：Pixel 7 Pro", m.ConnText.Text.Trim())
             Assert.Equal("断开", m.LANDebug.Text)
             Settle()
@@ -202,13 +206,18 @@ Public Class HomePageTests
         End Try
     End Sub
 
-    ' 网络调试 switches the phone to TCP, connects to its address and lists ADDRESS:5555.
+    ' 网络调试 switches the chosen phone to TCP, connects to its address and lists ADDRESS:5555,
+    ' also with a second device attached.
     <Fact>
     Public Sub NetworkDebuggingConnectsAndListsTheAddress()
         Dim m = App.Main
         Dim before = App.Dialogs.Count
         Try
             App.ShowPage(0)
+            Phone.Edit(Sub(d) d("serials") = New Object() {Phone.Serial, "0999OTHER"})
+            App.Click(m.RefreshDevices)
+            Settle()
+            Assert.Equal(Phone.Serial, m.ConnDevice.Text)
             Assert.Equal("网络调试", m.LANDebug.Text)    ' 断开 would end the program
             App.Click(m.LANDebug)
             Dim net As String = CType(Phone.State()("net"), Dictionary(Of String, Object))("ip") & ":5555"

@@ -216,6 +216,11 @@ Public Class ScriptPageTests
         For Each key In keys
             [Step](m.BtnSimu, key)
         Next
+        ' A loop count left empty is refused and adds nothing.
+        Dim asked = App.Dialogs.Count, written = m.BatScript.Text
+        [Step](Of runCtl2Gen)(m.ScriptSimu, Function(f) f.LoopOK, "TextBox1=i", "TextBox2=")
+        Assert.Equal({"ERROR|循环次数必须是数字！"}, App.DialogsSince(asked))
+        Assert.Equal(written, m.BatScript.Text)
         [Step](Of runCtl2Gen)(m.ScriptSimu, Function(f) f.LoopOK, "TextBox1=i", "TextBox2=3")
         [Step](Of runCtl2Gen)(m.ScriptSimu, Function(f) f.DelayOK, "TextBox6=5")
         Dim text = m.BatScript.Text
@@ -249,6 +254,8 @@ Public Class ScriptPageTests
             Assert.True(CType(pkgs("com.example.notes"), Dictionary(Of String, Object))("stopped"))
             Assert.DoesNotContain("com.example.powerdumper", Phone.Adb("-s " & Phone.Serial & " shell pm list packages"))
 
+            ' The reboot steps name the chosen phone, so they run with a second device attached.
+            Phone.Edit(Sub(d) d("serials") = New Object() {Phone.Serial, "0999OTHER"})
             Dim modes As New Dictionary(Of String, Func(Of sysCtl2Gen, Control)) From {
                 {"off", Function(f) f.Button1}, {"device", Function(f) f.Button4}, {"recovery", Function(f) f.Button3}, {"fastbootd", Function(f) f.Button2}}
             For Each b In modes

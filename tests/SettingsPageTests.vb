@@ -176,6 +176,11 @@ Public Class SettingsPageTests
             App.Click(m.FreshSpeedBtn)
             Assert.Equal("", m.FreshSpeedText.Text)
             Assert.Equal(before, Settings.freshCpuSpeed)
+            ' The box that cancelling emptied is refused when set again.
+            Dim n = App.Dialogs.Count
+            App.Click(m.FreshSpeedBtn)
+            Assert.Equal({"ERROR|刷新时间必须是数字！"}, App.DialogsSince(n))
+            Assert.Equal(before, Settings.freshCpuSpeed)
             App.Answer = Function(title) DialogResult.OK
             App.UI(Sub() m.FreshSpeedText.Text = "800")
             App.Click(m.FreshSpeedBtn)
