@@ -78,9 +78,9 @@ Module runCmd
     Public Function CurrentMode() '单设备时设备状态
         '判断连接模式
         CurrentMode = "nodevices"
-        ' Only the last 10 characters are checked, so the state comes from the last listed device.
-        ' For example, "device" plus two CRLF pairs is 6 + 4 = 10.
-        If Right(SC("adb devices"), 10).StartsWith("device") Then CurrentMode = "adb"
+        ' Any listed device in the "device" state counts, wherever it stands in the list, so an
+        ' unauthorized or offline entry listed last does not hide an attached phone.
+        If SC("adb devices").Contains(vbTab & "device") Then CurrentMode = "adb"
 
     End Function
     ''' <summary>

@@ -144,21 +144,26 @@ Public Class HomePageTests
         End Try
     End Sub
 
-    ' 刷新 lists the serials that adb lists, whatever their state, each whole; choosing an entry
-    ' reloads its facts and names its model.
+    ' 刷新 lists the serials that adb lists, whatever their state, each whole, and an offline entry
+    ' listed last hides no phone; choosing an entry reloads its facts and names its model.
     <Fact>
     Public Sub DeviceListFollowsAdbAndChoosingReloads()
         Dim m = App.Main
         Dim net = "127.0.0.2:5555"
+        ' 未检测到设备 would ask until a phone is listed last: the offline entry is then dropped.
+        App.Answer = Function(title)
+                         If title = "未检测到设备" Then Phone.Edit(Sub(d) d("serials") = New Object() {Phone.Serial, "0123UNAUTH", net})
+                         Return DialogResult.OK
+                     End Function
         Try
             App.ShowPage(0)
             Phone.Edit(Sub(d)
-                           d("serials") = New Object() {"0123UNAUTH", Phone.Serial, net}
-                           d("states") = New Dictionary(Of String, Object) From {{"0123UNAUTH", "unauthorized"}}
+                           d("serials") = New Object() {Phone.Serial, "0123UNAUTH", net, "0456OFFLINE"}
+                           d("states") = New Dictionary(Of String, Object) From {{"0123UNAUTH", "unauthorized"}, {"0456OFFLINE", "offline"}}
                        End Sub)
             App.Click(m.RefreshDevices)
             Settle()
-            Assert.Equal({"0123UNAUTH", Phone.Serial, net}, App.UI(Function() m.ConnDevice.Items.Cast(Of Object).Select(Function(x) x.ToString()).ToArray()))
+            Assert.Equal({Phone.Serial, "0123UNAUTH", net, "0456OFFLINE"}, App.UI(Function() m.ConnDevice.Items.Cast(Of Object).Select(Function(x) x.ToString()).ToArray()))
             SetProp("ro.product.model", "Pixel 7 Pro")
             App.UI(Sub() m.ConnDevice.SelectedIndex = 2)
             Assert.Equal("设备信息：Pixel 7 Pro", m.ConnText.Text.Trim())
@@ -166,6 +171,7 @@ Public Class HomePageTests
             Settle()
             Assert.Contains("Pixel 7 Pro", m.modelLabel.Text)
         Finally
+            App.Answer = Function(title) DialogResult.OK
             Settle()
             Phone.Reset()
             App.Click(m.RefreshDevices)
