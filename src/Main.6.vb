@@ -19,11 +19,12 @@ Partial Public Class Main
         ' n keeps counting past 10, so the notice shows at most once per run. Clearing the saved
         ' flag stops it from showing in later runs.
         If n = 10 And My.Settings.showAlwaysFreeDiag = True Then
-            Msgbox2(Me, "本工具永久免费，谨防倒卖！", "点击【我了解这是免费软件】查看官网与作者主页，且下次不再提示", "我了解这是免费软件", False, "取消")
-            JumpWeb("https://www.toolbox.example")
-            JumpWeb("https://space.bilibili.com/10000001")
-            My.Settings.showAlwaysFreeDiag = False
-            My.Settings.Save()
+            If Msgbox2(Me, "本工具永久免费，谨防倒卖！", "点击【我了解这是免费软件】查看官网与作者主页，且下次不再提示", "我了解这是免费软件", False, "取消") = "OK" Then
+                JumpWeb("https://www.toolbox.example")
+                JumpWeb("https://space.bilibili.com/10000001")
+                My.Settings.showAlwaysFreeDiag = False
+                My.Settings.Save()
+            End If
         End If
     End Sub
     '下面的242定制
