@@ -95,7 +95,7 @@ Partial Public Class Main
         If Replace(Replace(SC("adb -s " & ConnDevice.Text & " shell " & "pm path " & pkgName), "package:", ""), vbCrLf, "") = "" Then GetApkExist = False
     End Function
     '软件操作
-    Private Sub MaterialButton2_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
+    Private Sub EnablePkg_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
         If Not GetApkExist(pkg.Text) Then
             Msgbox2(Me, "ERROR", pkg.Text & "不存在，请检查包名！", "确定", True, "取消")
             Exit Sub
@@ -348,7 +348,7 @@ Partial Public Class Main
     ''' restores a system package for the current user, undoing the per-user removal done in
     ''' UniApk_Click.
     ''' </summary>
-    Private Sub ExtApk2_Click(sender As Object, e As EventArgs) Handles ExtApk.MouseWheel
+    Private Sub ExtApk_MouseWheel(sender As Object, e As EventArgs) Handles ExtApk.MouseWheel
         If SC("adb -s " & ConnDevice.Text & " shell cmd package install-existing " & pkg.Text).Contains("installed for user") Then
             Msgbox2(Me, "完成", "已重新安装系统软件 " & pkg.Text, "确定", False, "取消")
         End If
@@ -372,7 +372,7 @@ Partial Public Class Main
         LongMsgBox.LoadData.Text = sFinal
     End Sub
     '==更多工具===========================================================================================================
-    Private Sub MaterialSwitch2_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
+    Private Sub ChooseAll_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
         ' Both branches must name the same 18 boxes so the switch turns every preset on and off
         ' together.
         If ChooseAll.Checked = True Then

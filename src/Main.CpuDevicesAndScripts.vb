@@ -55,7 +55,7 @@ Partial Public Class Main
             Next
         Loop
     End Sub
-    Private Sub FreshSpeedbtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
+    Private Sub FreshSpeedBtn_Click(sender As Object, e As EventArgs) Handles FreshSpeedBtn.Click
         ' An empty or non-numeric box, as cancelling leaves it, is refused before the comparison.
         ' Values under 1000 ms need confirmation, and cancelling clears the box and keeps the
         ' previous speed.
@@ -80,23 +80,23 @@ Partial Public Class Main
         JumpWeb("https://space.bilibili.com/10000001")
     End Sub
 
-    Private Sub ExtApk2_Click(sender As Object, e As MouseEventArgs) Handles ExtApk.MouseWheel
+    Private Sub ExtApk_MouseWheel(sender As Object, e As MouseEventArgs) Handles ExtApk.MouseWheel
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click_1(sender As Object, e As EventArgs) Handles WinAnmiSlider.Click
+    Private Sub WinAnmiSlider_Click(sender As Object, e As EventArgs) Handles WinAnmiSlider.Click
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseMove
+    Private Sub WinAnmiSlider_MouseMove(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseMove
 
     End Sub
 
-    Private Sub WinAnmiSlider_Click2(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseUp
+    Private Sub WinAnmiSlider_MouseUp(sender As Object, e As MouseEventArgs) Handles WinAnmiSlider.MouseUp
 
     End Sub
 
-    Private Sub ChangeOpa_Click_1(sender As Object, e As EventArgs) Handles ChangeOpaPlus.Click
+    Private Sub ChangeOpaPlus_Click(sender As Object, e As EventArgs) Handles ChangeOpaPlus.Click
         ' Each step is rounded to one decimal, so from 0.3 seven clicks reach exactly 1; the
         ' click after that clamps to 1 and disables the button.
         If opa >= 1 Then
@@ -330,7 +330,7 @@ Partial Public Class Main
         ConnText.Text = "设备信息：" & SC("adb -s " & ConnDevice.Text & " shell getprop ro.product.model")
     End Sub
 
-    Private Sub EDLBtn_Click(sender As Object, e As EventArgs) Handles DownBtn.Click
+    Private Sub DownBtn_Click(sender As Object, e As EventArgs) Handles DownBtn.Click
         If Msgbox2(Me, "二次确认", "进入9008串口模式(非所有机型支持，请勿反馈)", "确定", True, "取消") = "OK" Then
             SC("adb -s " & ConnDevice.Text & " reboot edl")
             SnackBar(Me, "已重启并进入EDL模式", 3000)

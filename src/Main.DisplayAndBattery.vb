@@ -14,7 +14,7 @@ Partial Public Class Main
     ''' The package list must stay in step with DisableAll_Click so the same box maps to the same
     ''' package in both directions.
     ''' </summary>
-    Private Sub MaterialButton10_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
+    Private Sub EnableAll_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
         If bk.Checked = True Then runCmd.SC("adb -s " & ConnDevice.Text & " shell pm enable " & "com.google.android.apps.podcasts")
         If one.Checked = True Then runCmd.SC("adb -s " & ConnDevice.Text & " shell pm enable " & "com.google.android.apps.subscriptions.red")
         If gb.Checked = True Then runCmd.SC("adb -s " & ConnDevice.Text & " shell pm enable " & "com.google.android.inputmethod.latin")
@@ -68,7 +68,7 @@ Partial Public Class Main
 #Region "屏幕密度分辨率"
 
     '密度
-    Private Sub MaterialButton4_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
+    Private Sub ChangeDens_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
         ' A type must be selected. SelectedItem is Nothing otherwise and ToString throws.
         If DensType.SelectedItem.ToString = "DPI" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density " & DensNum.Text)
@@ -303,7 +303,7 @@ Partial Public Class Main
 
 #Region "主题切换"
 
-    Private Sub MaterialButton2_Click_1(sender As Object, e As EventArgs) Handles SwitchTheme.Click
+    Private Sub SwitchTheme_Click(sender As Object, e As EventArgs) Handles SwitchTheme.Click
         colorNum += 1
         Select Case colorNum
             Case 1
@@ -436,13 +436,13 @@ Partial Public Class Main
 
 #Region "系统字体"
 
-    Private Sub SysFontSlider_Scroll(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
+    Private Sub SysFontSlider_MouseMove(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
         ' MouseMove only updates the label. The scale is applied on MouseUp. Each slider step is
         ' 0.04x, e.g. 25 gives 1x and 50 gives 2x.
         FontSetInfo.Text = "设定倍数：" & SysFontSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub SysFontSlider_Click2(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
+    Private Sub SysFontSlider_MouseUp(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
         ' font_scale takes the same step of 0.04 per slider unit as the label, so the value sent
         ' matches the value shown.
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put system font_scale " & SysFontSlider.Value * 0.04)
@@ -457,11 +457,11 @@ Partial Public Class Main
     ''' <summary>
     ''' The same 0.04x step as the font slider. Here the value is only shown in the label.
     ''' </summary>
-    Private Sub WinAnmiSlider_Click(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
+    Private Sub WinAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub DuraAnmiSlider_Click(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
+    Private Sub DuraAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
     End Sub
 

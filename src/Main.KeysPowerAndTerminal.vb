@@ -10,21 +10,21 @@ Imports Microsoft.Win32
 Partial Public Class Main
     Inherits MaterialForm
 
-    Private Sub ProgAnmiSlider_Click(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
+    Private Sub ProgAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
         '读取程序动画
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
     End Sub
-    Private Sub WinAnmiSlider_Click2(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
+    Private Sub WinAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global window_animation_scale " & WinAnmiSlider.Value * 0.04)
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "窗口动画倍数：" & WinAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
-    Private Sub DuraAnmiSlider_Click2(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
+    Private Sub DuraAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global transition_animation_scale " & DuraAnmiSlider.Value * 0.04)
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "过渡动画倍数：" & DuraAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
-    Private Sub ProgAnmiSlider_Click2(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
+    Private Sub ProgAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
         runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put global animator_duration_scale " & ProgAnmiSlider.Value * 0.04)
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "程序动画倍数：" & ProgAnmiSlider.Value * 0.04 & "x", 2000)
@@ -32,7 +32,7 @@ Partial Public Class Main
 
     '一般设置
     '自动锁屏时间设置
-    Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
+    Private Sub AutoLockScreen_Click(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
         If Not IsNumeric(LockScrDura.Text) Then
             runCmd.Msgbox2(Me, "ERROR", "锁屏时间必须是数字！", "确定", False, "取消")
             Exit Sub
@@ -57,7 +57,7 @@ Partial Public Class Main
         runCmd.InputKeyevent("4", ConnDevice.Text)
         runCmd.SnackBar(Me, "返回键", 500)
     End Sub
-    Private Sub LSBtn_Clic1k(sender As Object, e As MouseEventArgs) Handles LSBtn.MouseUp
+    Private Sub LSBtn_MouseUp(sender As Object, e As MouseEventArgs) Handles LSBtn.MouseUp
         Select Case e.Button
             Case MouseButtons.Left
                 runCmd.InputKeyevent("26", ConnDevice.Text)
@@ -81,7 +81,7 @@ Partial Public Class Main
         runCmd.InputKeyevent("25", ConnDevice.Text)
         runCmd.SnackBar(Me, "音量-", 500)
     End Sub
-    Private Sub SCBtn_Click(sender As Object, e As MouseEventArgs) Handles SCBtn.MouseUp
+    Private Sub SCBtn_MouseUp(sender As Object, e As MouseEventArgs) Handles SCBtn.MouseUp
         Select Case e.Button
             Case MouseButtons.Left
                 Dim pngname As String = Now.ToString("yyyy-MM-dd_HH-mm-ss")
@@ -198,7 +198,7 @@ Partial Public Class Main
             runCmd.SnackBar(Me, "已恢复真实电池信息", 3000)
         End If
     End Sub
-    Private Sub MaterialSwitch1_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
+    Private Sub AllowDg_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
         If AllowDg.Checked = True Then
             My.Settings.allowDowngrade = True
         Else
@@ -206,7 +206,7 @@ Partial Public Class Main
         End If
         My.Settings.Save()
     End Sub
-    Private Sub MaterialButton6_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
+    Private Sub SavaPath_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
         My.Settings.pushFilePath = RePathOnPhone.Text
         My.Settings.Save()
     End Sub
@@ -215,7 +215,7 @@ Partial Public Class Main
         My.Settings.Save()
         runCmd.SnackBar(Me, "已设置默认启动页面", 3000)
     End Sub
-    Private Sub commandText_Click(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
+    Private Sub commandText_KeyDown(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
         If e.KeyCode = Keys.Enter Then
             If My.Settings.clearO Then resultArea.Text = ""
             If commandText.Text = ("adb shell") Then
@@ -300,7 +300,7 @@ Partial Public Class Main
             My.Settings.PushToPcDel = False
         End If
     End Sub
-    Private Sub MaterialButton11_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
+    Private Sub LogInfo_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
         Try
             Process.Start("Log\history.txt")
         Catch

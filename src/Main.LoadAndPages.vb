@@ -297,14 +297,14 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Main_Load2(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.Height = 580
         Me.Width = xpkjWidth
     End Sub
 #End Region
 #Region "主页面分页功能函数"
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
+    Private Sub MaterialTabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
         Select Case MaterialTabControl1.SelectedIndex
             Case 0 '设备信息页面
                 Call CheckConnection(Me)

@@ -9,7 +9,7 @@ Public Class TouchSimuCtl
 
 
     End Sub
-    Private Sub touchSimu_Load(
+    Private Sub TouchSimuCtl_Load(
     ByVal sender As System.Object,
     ByVal e As System.EventArgs) _
     Handles MyBase.Load

@@ -1,11 +1,11 @@
 Imports MaterialSkin
 Public Class newScriptFile2Gen
 
-    Private Sub NewScript_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub newScriptFile2Gen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBox3.Text = Now()
     End Sub
 
-    Private Sub ChangeBatPer_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
+    Private Sub CreateNew_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
         ' WriteAllText saves UTF-8 without a BOM, so chcp 65001 lets cmd show the Chinese echo
         ' lines correctly.
         TextBox4.Text = "chcp 65001
