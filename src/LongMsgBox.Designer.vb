@@ -24,7 +24,7 @@ Partial Class LongMsgBox
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(LongMsgBox))
         Me.MaterialButton1 = New MaterialSkin.Controls.MaterialButton()
-        Me.WipeApk = New MaterialSkin.Controls.MaterialButton()
+        Me.CloseBtn = New MaterialSkin.Controls.MaterialButton()
         Me.MaterialCard2 = New MaterialSkin.Controls.MaterialCard()
         Me.LoadData = New MaterialSkin.Controls.MaterialLabel()
         Me.MaterialCard2.SuspendLayout()
@@ -51,26 +51,26 @@ Partial Class LongMsgBox
         Me.MaterialButton1.UseAccentColor = False
         Me.MaterialButton1.UseVisualStyleBackColor = True
         '
-        'WipeApk
+        'CloseBtn
         '
-        Me.WipeApk.AutoSize = False
-        Me.WipeApk.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.WipeApk.Density = MaterialSkin.Controls.MaterialButton.MaterialButtonDensity.Default
-        Me.WipeApk.Depth = 0
-        Me.WipeApk.HighEmphasis = True
-        Me.WipeApk.Icon = Global.搞机工具箱.My.Resources.Resources.window_close
-        Me.WipeApk.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.WipeApk.Location = New System.Drawing.Point(352, 504)
-        Me.WipeApk.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
-        Me.WipeApk.MouseState = MaterialSkin.MouseState.HOVER
-        Me.WipeApk.Name = "WipeApk"
-        Me.WipeApk.NoAccentTextColor = System.Drawing.Color.Empty
-        Me.WipeApk.Size = New System.Drawing.Size(120, 32)
-        Me.WipeApk.TabIndex = 6
-        Me.WipeApk.Text = "关闭"
-        Me.WipeApk.Type = MaterialSkin.Controls.MaterialButton.MaterialButtonType.Contained
-        Me.WipeApk.UseAccentColor = False
-        Me.WipeApk.UseVisualStyleBackColor = True
+        Me.CloseBtn.AutoSize = False
+        Me.CloseBtn.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.CloseBtn.Density = MaterialSkin.Controls.MaterialButton.MaterialButtonDensity.Default
+        Me.CloseBtn.Depth = 0
+        Me.CloseBtn.HighEmphasis = True
+        Me.CloseBtn.Icon = Global.搞机工具箱.My.Resources.Resources.window_close
+        Me.CloseBtn.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.CloseBtn.Location = New System.Drawing.Point(352, 504)
+        Me.CloseBtn.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
+        Me.CloseBtn.MouseState = MaterialSkin.MouseState.HOVER
+        Me.CloseBtn.Name = "CloseBtn"
+        Me.CloseBtn.NoAccentTextColor = System.Drawing.Color.Empty
+        Me.CloseBtn.Size = New System.Drawing.Size(120, 32)
+        Me.CloseBtn.TabIndex = 6
+        Me.CloseBtn.Text = "关闭"
+        Me.CloseBtn.Type = MaterialSkin.Controls.MaterialButton.MaterialButtonType.Contained
+        Me.CloseBtn.UseAccentColor = False
+        Me.CloseBtn.UseVisualStyleBackColor = True
         '
         'MaterialCard2
         '
@@ -106,7 +106,7 @@ Partial Class LongMsgBox
         Me.ClientSize = New System.Drawing.Size(411, 475)
         Me.Controls.Add(Me.MaterialCard2)
         Me.Controls.Add(Me.MaterialButton1)
-        Me.Controls.Add(Me.WipeApk)
+        Me.Controls.Add(Me.CloseBtn)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.FormStyle = MaterialSkin.Controls.MaterialForm.FormStyles.ActionBar_None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -122,7 +122,7 @@ Partial Class LongMsgBox
 
     End Sub
 
-    Friend WithEvents WipeApk As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents CloseBtn As MaterialSkin.Controls.MaterialButton
     Friend WithEvents MaterialButton1 As MaterialSkin.Controls.MaterialButton
     Friend WithEvents MaterialCard2 As MaterialSkin.Controls.MaterialCard
     Friend WithEvents LoadData As MaterialSkin.Controls.MaterialLabel

@@ -3,10 +3,7 @@ Imports MaterialSkin
 Public Class LongMsgBox
 
 
-    ''' <summary>
-    ''' Despite its name, WipeApk only closes this dialog; nothing is wiped.
-    ''' </summary>
-    Private Sub WipeApk_Click(sender As Object, e As EventArgs) Handles WipeApk.Click
+    Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
         Me.Close()
 
     End Sub

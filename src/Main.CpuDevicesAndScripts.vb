@@ -275,11 +275,10 @@ Partial Public Class Main
             Else
                 vnow = (Replace(voltageX(1), "voltage:", "") / 1000) '电压
             End If
-            ' findstr is a Windows command, so the dumpsys output is filtered on the PC side. The
-            ' cpu field is reused here to hold the split text.
-            cpu = Split(SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
+            ' findstr is a Windows command, so the dumpsys output is filtered on the PC side.
+            tempParts = Split(SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
             ' Battery temperature is reported in tenths of a degree, so 312 becomes 31.2.
-            Dim tempnow As String = cpu(1) / 10
+            Dim tempnow As String = tempParts(1) / 10
             Dim batRecord As String = "00:00:00," & CInt(batnow) & "," & tempnow & vbCrLf
             If RecordTemp.Checked Then
                 ' The power value is logged with its "P=" prefix and "W" unit removed.

@@ -80,10 +80,10 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "修改完成！", 3000)
         ' The density is read back on a separate thread, so the click returns without waiting for
         ' adb.
-        Dim dmg = New Thread(Sub()
+        Dim d = New Thread(Sub()
                                  GetDens()
                              End Sub)
-        dmg.Start()
+        d.Start()
     End Sub
 
     Private Sub ChangeReso_Click(sender As Object, e As EventArgs) Handles ChangeReso.Click

@@ -160,12 +160,12 @@ Partial Public Class Main
             Else
                 Dim PowVol As String = Replace(voltA(1), "voltage:", "") / 1000
             End If
-            cpu = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
-            Dim cpuTmp As String = cpu(1) / 10
-            Dim Bat = dtStr & "," & PowLevel & "," & cpuTmp & vbCrLf
+            tempParts = Split(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
+            Dim temp As String = tempParts(1) / 10
+            Dim Bat = dtStr & "," & PowLevel & "," & temp & vbCrLf
             If RecordTemp.Checked Then
-                Dim cpuPower As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
-                Bat = dtStr & "," & PowLevel & "," & cpuTmp & "," & Replace(cpuPower, "W", "")
+                Dim power As String = Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
+                Bat = dtStr & "," & PowLevel & "," & temp & "," & Replace(power, "W", "")
             End If
             batSta.SelectedText = Bat
             batSta.Focus()
@@ -316,11 +316,11 @@ Partial Public Class Main
             runCmd.Msgbox2(Me, "ERROR", pkg.Text & "不存在，请检查包名！", "确定", False, "取消")
         Else
             If runCmd.SC("adb -s " & ConnDevice.Text & " shell pm list package -3").Contains(pkg.Text) Then
-                Dim ADBGT = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.sdk"))
+                Dim sdk = Int(runCmd.SC("adb -s " & ConnDevice.Text & " shell getprop ro.build.version.sdk"))
                 Dim code As Integer = 0
-                Select Case ADBGT
+                Select Case sdk
                     Case Is < 25
-                        runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓7.1.2以下的系统(SDK" & ADBGT & ")", "确定", False, "知道了")
+                        runCmd.Msgbox2(Me, "ERROR", "本功能不支持安卓7.1.2以下的系统(SDK" & sdk & ")", "确定", False, "知道了")
                         Exit Sub
                     Case 25
                         code = 145
@@ -383,8 +383,8 @@ Partial Public Class Main
         Label15.Visible = False
         Label36.Left = 40
         MaterialCard9.Left = 40
-        xpkjWidth = 450
-        Me.Width = xpkjWidth
+        windowWidth = 450
+        Me.Width = windowWidth
         Me.WindowState = FormWindowState.Minimized
         Me.WindowState = FormWindowState.Normal
     End Sub
@@ -401,13 +401,13 @@ Partial Public Class Main
             End If
         End If
         LANDebug.Text = "连接中..."
-        Dim onRefreshThread As New Thread(AddressOf RunLABADB)
+        Dim onRefreshThread As New Thread(AddressOf RunLANADB)
         onRefreshThread.Start()
     End Sub
     ' Runs on its own thread: the adb calls stay here, and each read or change of a control goes to
     ' the window's thread through Invoke. "连接中..." stays until the work ends, unless the device
     ' list reloaded after a connection has set the button already.
-    Public Sub RunLABADB()
+    Public Sub RunLANADB()
         Dim device As String = Invoke(Function() ConnDevice.Text)
         Dim CheckIP As String = (Replace((Replace((Split((runCmd.SC("adb -s " & device & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet")), "/")(0)), "inet ", "")), " ", ""))
         If runCmd.SC("adb -s " & device & " tcpip 5555").Contains("restarting") Then

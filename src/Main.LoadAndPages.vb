@@ -44,9 +44,9 @@ Partial Public Class Main
         TabPage8.BackColor = Color.WhiteSmoke
         TabPage9.BackColor = Color.WhiteSmoke
         TabPage10.BackColor = Color.WhiteSmoke
-        ' xpkjWidth is read again by the Activated handler, which resets the window to this width
+        ' windowWidth is read again by the Activated handler, which resets the window to this width
         ' every time the form is activated.
-        xpkjWidth = 960
+        windowWidth = 960
         Me.Height = 580
         Me.Width = 960
         Opacity = opa
@@ -143,7 +143,7 @@ Partial Public Class Main
     Sub GetDeviceData()
         ' One load at a time: a load started while another runs (page 0 chosen again, another
         ' device chosen, the list refreshed) waits for it, so the labels end with the last one's
-        ' facts. cpu is this load's own, not the field that the battery recording uses.
+        ' facts. cpu is this load's own array, not a field.
         SyncLock Me
             Dim cpu() As String
             '设置局域网调试按钮名称
@@ -160,18 +160,18 @@ Partial Public Class Main
             odmLabel.Text = "代号：" + SC("adb -s " + ConnDevice.Text + " shell getprop ro.product.odm.name")
 
             Try
-                Dim num As Object
-                num = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
+                Dim sdk As Object
+                sdk = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
 
                 ' API level 34 or higher adds the install flag stored in over14. If the SDK value is
                 ' not numeric, Int throws, the catch shows N/A, and over14 keeps its previous value.
-                If num > 33 Then
+                If sdk > 33 Then
                     over14 = " --bypass-low-target-sdk-block "
                 Else
                     over14 = " "
                 End If
 
-                androidLabel.Text = "系统：" + "Android " + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.release"), vbCrLf, " ") + "(API" & num & ")"
+                androidLabel.Text = "系统：" + "Android " + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.release"), vbCrLf, " ") + "(API" & sdk & ")"
 
             Catch
 
@@ -233,11 +233,11 @@ Partial Public Class Main
                 resoLabel.Text = "显示信息：N/A"
             End Try
             Try
-                Dim rorr As String
-                rorr = SC("adb -s " + ConnDevice.Text + " shell ls /dev/block")
+                Dim blockDevices As String
+                blockDevices = SC("adb -s " + ConnDevice.Text + " shell ls /dev/block")
                 ' Any "sda" entry in /dev/block is taken to mean UFS. Everything else is reported as
                 ' eMMC.
-                If rorr.Contains("sda") Then
+                If blockDevices.Contains("sda") Then
                     romLabel.Text = "闪存类型：UFS"
                 Else
                     romLabel.Text = "闪存类型：eMMC"
@@ -299,7 +299,7 @@ Partial Public Class Main
 
     Private Sub Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.Height = 580
-        Me.Width = xpkjWidth
+        Me.Width = windowWidth
     End Sub
 #End Region
 #Region "主页面分页功能函数"
@@ -336,8 +336,8 @@ Partial Public Class Main
                 Try
                     ' An API level above 28 means Android 10 or later. The warning is shown only
                     ' once, and a non-numeric SDK value skips it silently.
-                    Dim rom = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
-                    If rom > 28 Then
+                    Dim sdk = Int(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.version.sdk"))
+                    If sdk > 28 Then
                         If My.Settings.ShowAndroid10 = True Then
                             Msgbox2(Me, "警告", "检测到你的系统大于Android 10，部分功能可能不受支持，无需反馈！", "不再提示", False, "取消")
                             My.Settings.ShowAndroid10 = False

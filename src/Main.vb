@@ -18,7 +18,7 @@ Partial Public Class Main
 
     '全局变量区
 
-    Dim cpu() As String, Arr() As String, filePath() As String, battPer As String, over14 As String, apkPath As String,
+    Dim tempParts() As String, Arr() As String, filePath() As String, battPer As String, over14 As String, apkPath As String,
         serio As String, resu As String, absPath = Application.StartupPath + "\ApkExt\"
     ''' <summary>
     ''' freshSpeed and colorNum have no As clause and end the list, so they are Object and
@@ -29,7 +29,7 @@ Partial Public Class Main
     ''' counter starts at 0.
     ''' </summary>
     Dim opa As Double = My.Settings.windowOpc, autoFill As Object = My.Settings.autoFill, inThisSelectedIndex As Boolean, iAT As Integer, n As Integer, defPage As Integer,
-        time As Integer, sec As Integer, min As Integer, hor As Integer, tempBat As Integer, xpkjWidth As Integer,
+        time As Integer, sec As Integer, min As Integer, hor As Integer, tempBat As Integer, windowWidth As Integer,
         freshSpeed = My.Settings.freshCpuSpeed, colorNum = 0
 
     'Windows 窗体设计器所必需的

@@ -60,8 +60,8 @@ Module runCmd
         If pkg = True Then
             Try
                 ' Takes the piece after the last "u0 ", which is the text just before the "/".
-                Dim cunt As Integer = UBound(Split(items(0), "u0 "))
-                GetPkg = Split(items(0), "u0 ")(cunt) '包名
+                Dim lastIndex As Integer = UBound(Split(items(0), "u0 "))
+                GetPkg = Split(items(0), "u0 ")(lastIndex) '包名
             Catch
                 GetPkg = "获取中..."
             End Try

@@ -211,7 +211,7 @@ Public Class BatteryPageTests
             Assert.Equal(450, App.UI(Function() m.Width))
         Finally
             App.UI(Sub()
-                       GetType(Main).GetField("xpkjWidth", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(m, 960)
+                       GetType(Main).GetField("windowWidth", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(m, 960)
                        m.Width = 960
                        Array.ForEach(sides, Sub(c) c.Visible = True)
                        m.Label36.Left = left36
