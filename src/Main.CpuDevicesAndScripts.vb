@@ -34,18 +34,16 @@ Partial Public Class Main
             ' between reads; freshSpeed is untyped and holds the text saved from FreshSpeedText.
             Thread.Sleep(freshSpeed * 0.9)
             Dim cpuArray As String()
-            Dim cpuInfo As String
-            cpuInfo = SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/system/cpu/cpu*/cpufreq/scaling_cur_freq")
 
             ' Any core index with no matching line makes cpuArray(i) throw. An empty or
             ' non-numeric line makes the division throw. Either way the Catch hides that core's
             ' label, so only cores that report a frequency stay visible.
-            cpuArray = Split(cpuInfo, vbCrLf)
+            cpuArray = Split(SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/system/cpu/cpu*/cpufreq/scaling_cur_freq"), vbCrLf)
             For i As Integer = 0 To 11
                 Try
                     ' Values are in kHz and CInt rounds to whole MHz, so "1804800" shows as "CPU
                     ' i: 1805".
-                    MaterialCard3.Controls("cpu" & i & "Data").Text = "CPU " & i & ": " & CInt(cpuArray(i) / 1000) & ""
+                    MaterialCard3.Controls("cpu" & i & "Data").Text = "CPU " & i & ": " & CInt(cpuArray(i) / 1000)
                     MaterialCard3.Controls("cpu" & i & "Data").Visible = True
 
                 Catch
@@ -205,9 +203,9 @@ Partial Public Class Main
             SC("adb -s " & ConnDevice.Text & " shell am force-stop com.example.powerdumper")
             SC("adb -s " & ConnDevice.Text & " shell am start -n com.example.powerdumper/.MainActivity")
             SnackBar(Me, "已启动《功率计》App，可锁屏后自动读取功率", 3000)
-            MaterialLabel16.Text = ("时间, 电量, 温度, 功率")
+            MaterialLabel16.Text = "时间, 电量, 温度, 功率"
         Else
-            MaterialLabel16.Text = ("时间, 电量, 温度")
+            MaterialLabel16.Text = "时间, 电量, 温度"
         End If
 
     End Sub
@@ -271,19 +269,19 @@ Partial Public Class Main
             voltageX = Split(voltagenow, "voltage: ")
             Dim vnow As String = ""
             If voltagenow.Contains("Max charging voltage:") Then
-                vnow = (Replace(voltageX(2), "voltage:", "") / 1000)
+                vnow = Replace(voltageX(2), "voltage:", "") / 1000
             Else
-                vnow = (Replace(voltageX(1), "voltage:", "") / 1000) '电压
+                vnow = Replace(voltageX(1), "voltage:", "") / 1000 '电压
             End If
             ' findstr is a Windows command, so the dumpsys output is filtered on the PC side.
             tempParts = Split(SC("adb -s " & ConnDevice.Text & " shell dumpsys battery | findstr temp"), "temperature:")
             ' Battery temperature is reported in tenths of a degree, so 312 becomes 31.2.
             Dim tempnow As String = tempParts(1) / 10
-            Dim batRecord As String = "00:00:00," & CInt(batnow) & "," & tempnow & vbCrLf
+            Dim batRecord As String = "00:00:00," & batnow & "," & tempnow & vbCrLf
             If RecordTemp.Checked Then
                 ' The power value is logged with its "P=" prefix and "W" unit removed.
                 Dim powerd As String = Replace(SC("adb -s " & ConnDevice.Text & " shell dumpsys activity com.example.powerdumper/.MainActivity power | findstr P="), "P=", "")
-                batRecord = "00:00:00," & CInt(batnow) & "," & tempnow & "," & Replace(powerd, "W", "")
+                batRecord = "00:00:00," & batnow & "," & tempnow & "," & Replace(powerd, "W", "")
             End If
             ' SelectedText inserts at the caret, which follows the text that was cleared above.
             batSta.SelectedText = batRecord
@@ -404,7 +402,6 @@ Partial Public Class Main
     Public Sub ShowFreqTable(cpu As Integer)
         LongMsgBox.Show()
         LongMsgBox.Text = "CPU " & cpu & " 频率表"
-        Dim freqData As String = ""
         ' The sysfs list is kHz values separated by spaces and ends with a space. Removing the
         ' line break and splitting on spaces leaves an empty last piece, which the loop below
         ' skips by stopping at UBound - 1. For example, "300000 576000 \r\n" becomes 300 and 576
@@ -412,8 +409,7 @@ Partial Public Class Main
         Dim freqRaw As String() = Split(Replace(SC("adb -s " & ConnDevice.Text & " shell cat /sys/devices/system/cpu/cpu" & cpu & "/cpufreq/scaling_available_frequencies"), vbCrLf, ""), " ")
         Dim freqFormatted As String = "CPU " & cpu & " 频率表(MHz)" & vbCrLf & vbCrLf  ' 添加标题
         For i As Integer = 0 To UBound(freqRaw) - 1
-            freqData = CInt(freqRaw(i) / 1000)
-            freqFormatted &= freqData & vbCrLf ' 每个频率后添加换行符
+            freqFormatted &= CInt(freqRaw(i) / 1000) & vbCrLf ' 每个频率后添加换行符
         Next
         LongMsgBox.LoadData.Text = freqFormatted
         LongMsgBox.Width = LongMsgBox.LoadData.Width - 240

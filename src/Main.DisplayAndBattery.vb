@@ -75,7 +75,7 @@ Partial Public Class Main
         Else
             ' Any type other than DPI is converted by GetDensDPI against the current resolution
             ' before it is sent.
-            runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
+            runCmd.SC("adb -s " & ConnDevice.Text & " shell wm density " & GetDensDPI(DensNum.Text, GetReso()))
         End If
         runCmd.SnackBar(Me, "修改完成！", 3000)
         ' The density is read back on a separate thread, so the click returns without waiting for
@@ -408,8 +408,7 @@ Partial Public Class Main
 
     Private Sub ChangeBatPer_Click(sender As Object, e As EventArgs) Handles ChangeBatPer.Click
         ' The level text goes to the device as typed. Only a confirmed "OK" sends it.
-        Dim msg = runCmd.Msgbox2(Me, "二次确认", "修改电量为 " + BatPer.Text + "% ?", "确定", True, "取消")
-        If msg = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "修改电量为 " + BatPer.Text + "% ?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " shell" & " dumpsys battery set level " & BatPer.Text)
             runCmd.SnackBar(Me, "已修改电量为 " + BatPer.Text + "%", 3000)
         End If
@@ -418,8 +417,7 @@ Partial Public Class Main
     Private Sub ChangeBatVol_Click(sender As Object, e As EventArgs) Handles ChangeBatVol.Click
         ' CDbl throws on non-numeric text, before any dialog is shown.
         Dim TempNum As Double = CDbl(BatVol.Text)
-        Dim msg = runCmd.Msgbox2(Me, "二次确认", "修改电池温度为 " & TempNum & "℃ ?", "确定", True, "取消")
-        If msg = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "修改电池温度为 " & TempNum & "℃ ?", "确定", True, "取消") = "OK" Then
             ' Anything below absolute zero is refused, but only after the user has confirmed.
             If TempNum < -273.15 Then
                 runCmd.Msgbox2(Me, "?????", "开尔文的棺材板压不住了！", "确定", False, "取消")

@@ -37,8 +37,7 @@ Partial Public Class Main
             runCmd.Msgbox2(Me, "ERROR", "锁屏时间必须是数字！", "确定", False, "取消")
             Exit Sub
         End If
-        Dim AskDura As String = runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消")
-        If AskDura = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " shell settings put system screen_off_timeout " & LockScrDura.Text * 1000)
             runCmd.SnackBar(Me, "已修改自动锁屏时间为 " & LockScrDura.Text & "s", 3000)
             LockDuraNow.Text = "当前锁屏时间：" & Replace(runCmd.SC("adb -s " & ConnDevice.Text & " shell settings get system screen_off_timeout"), vbCrLf, "") / 1000 & " s"
@@ -99,22 +98,19 @@ Partial Public Class Main
         End Select
     End Sub
     Private Sub RebootBtn_Click(sender As Object, e As EventArgs) Handles RebootBtn.Click
-        Dim AskReboot As String = runCmd.Msgbox2(Me, "二次确认", "重启?", "确定", True, "取消")
-        If AskReboot = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "重启?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " shell reboot")
             runCmd.SnackBar(Me, "已重启", 3000)
         End If
     End Sub
     Private Sub FBBtn_Click(sender As Object, e As EventArgs) Handles FBBtn.Click
-        Dim AskFB As String = runCmd.Msgbox2(Me, "二次确认", "进入Fastboot模式?", "确定", True, "取消")
-        If AskFB = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "进入Fastboot模式?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " reboot bootloader")
             runCmd.SnackBar(Me, "已重启并进入Fastboot模式", 3000)
         End If
     End Sub
     Private Sub RecBtn_Click(sender As Object, e As EventArgs) Handles RecBtn.Click
-        Dim AskRec As String = runCmd.Msgbox2(Me, "二次确认", "进入Recovery模式?", "确定", True, "取消")
-        If AskRec = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "进入Recovery模式?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " reboot recovery")
             runCmd.SnackBar(Me, "已重启并进入Recovery模式", 3000)
         End If
@@ -126,8 +122,7 @@ Partial Public Class Main
         runCmd.SnackBar(Me, "已启动", 3000)
     End Sub
     Private Sub PowerBtn_Click(sender As Object, e As EventArgs) Handles PowerBtn.Click
-        Dim AskPower As String = runCmd.Msgbox2(Me, "二次确认", "关机?", "确定", True, "取消")
-        If AskPower = "OK" Then
+        If runCmd.Msgbox2(Me, "二次确认", "关机?", "确定", True, "取消") = "OK" Then
             runCmd.SC("adb -s " & ConnDevice.Text & " reboot -p")
             runCmd.SnackBar(Me, "已关机", 3000)
         End If
@@ -218,16 +213,14 @@ Partial Public Class Main
     Private Sub commandText_KeyDown(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
         If e.KeyCode = Keys.Enter Then
             If My.Settings.clearO Then resultArea.Text = ""
-            If commandText.Text = ("adb shell") Then
+            If commandText.Text = "adb shell" Then
                 runCmd.Msgbox2(Me, "ERROR", "shell后的命令为空！", "确定", False, "取消")
             Else
                 If commandText.Text.Contains("--user 0") Then
-                    Dim AskVoid As String = runCmd.Msgbox2(Me, "警告", "强制卸载系统软件可导致无法开机！", "取消操作", True, "继续卸载")
-                    If AskVoid = "OK" Then Exit Sub
+                    If runCmd.Msgbox2(Me, "警告", "强制卸载系统软件可导致无法开机！", "取消操作", True, "继续卸载") = "OK" Then Exit Sub
                 End If
                 If Not commandText.Text.StartsWith("adb") Then
-                    Dim AskError = runCmd.Msgbox2(Me, "ERROR", "非ADB命令！", "确定", False, "取消")
-                    If AskError = "OK" Then commandText.Text = ""
+                    If runCmd.Msgbox2(Me, "ERROR", "非ADB命令！", "确定", False, "取消") = "OK" Then commandText.Text = ""
                     Exit Sub
                 End If
                 resultArea.SelectedText = "[SED]:" & vbCrLf & commandText.Text & vbCrLf
@@ -277,7 +270,7 @@ Partial Public Class Main
             My.Settings.autoFill = False
             pkg.Hint = "软件包名"
             My.Settings.Save()
-            pkg.Text = ("")
+            pkg.Text = ""
         End If
     End Sub
 
@@ -354,15 +347,13 @@ Partial Public Class Main
                 Dim disableState As String
                 If runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & code + 1 & " s16 " & pkg.Text & " i32 0").Contains("1") Then
                     disableState = "已被禁止卸载，是否允许？"
-                    Dim AskEnable As String = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & disableState, "允许", True, "取消")
-                    If AskEnable = "OK" Then
+                    If runCmd.Msgbox2(Me, "状态", pkg.Text & " " & disableState, "允许", True, "取消") = "OK" Then
                         runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & code & "  s16  " & pkg.Text & " i32 0 i32 0")
                         runCmd.SnackBar(Me, "已允许卸载 " & pkg.Text, 3000)
                     End If
                 Else
                     disableState = "当前可卸载，是否禁止卸载？"
-                    Dim AskDisable As String = runCmd.Msgbox2(Me, "状态", pkg.Text & " " & disableState, "禁止", True, "取消")
-                    If AskDisable = "OK" Then
+                    If runCmd.Msgbox2(Me, "状态", pkg.Text & " " & disableState, "禁止", True, "取消") = "OK" Then
                         runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & code & "  s16  " & pkg.Text & " i32 1 i32 0")
                         If runCmd.SC("adb -s " & ConnDevice.Text & " shell service call package " & code + 1 & " s16 " & pkg.Text & " i32 0").Contains("1") Then
                             runCmd.SnackBar(Me, "已禁止卸载 " & pkg.Text, 3000)
@@ -394,8 +385,7 @@ Partial Public Class Main
 
     Private Sub LANDebug_Click(sender As Object, e As EventArgs) Handles LANDebug.Click
         If LANDebug.Text = "断开" Then
-            Dim DisDevice As String = runCmd.SC("adb -s " & ConnDevice.Text & " disconnect " & ConnDevice.Text)
-            If DisDevice.Contains("disconnected") Then
+            If runCmd.SC("adb -s " & ConnDevice.Text & " disconnect " & ConnDevice.Text).Contains("disconnected") Then
                 runCmd.Msgbox2(Me, "完成", "已断开 " & ConnDevice.Text & "。请重启软件！", "确定", False, "退出软件")
                 End
             End If
@@ -409,7 +399,7 @@ Partial Public Class Main
     ' list reloaded after a connection has set the button already.
     Public Sub RunLANADB()
         Dim device As String = Invoke(Function() ConnDevice.Text)
-        Dim CheckIP As String = (Replace((Replace((Split((runCmd.SC("adb -s " & device & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet")), "/")(0)), "inet ", "")), " ", ""))
+        Dim CheckIP As String = Replace(Replace(Split(runCmd.SC("adb -s " & device & " shell ip addr show to 0.0.0.0/0 scope global | findstr inet"), "/")(0), "inet ", ""), " ", "")
         If runCmd.SC("adb -s " & device & " tcpip 5555").Contains("restarting") Then
             If runCmd.SC("adb connect " & CheckIP).Contains("connected") Then
                 Invoke(Sub()

@@ -48,7 +48,7 @@ Partial Public Class Main
         ' every time the form is activated.
         windowWidth = 960
         Me.Height = 580
-        Me.Width = 960
+        Me.Width = windowWidth
         Opacity = opa
         ' This has to run before ConnDevice.Text is read below.
         Call CheckConnection(Me)
@@ -201,8 +201,7 @@ Partial Public Class Main
             End Try
             buildLabel.Text = "编译版本：" + Replace(SC("adb -s " + ConnDevice.Text + " shell getprop ro.build.fingerprint"), vbCrLf, " ")
             Try
-                Dim uname As String = Replace(SC("adb -s " + ConnDevice.Text + " shell uname -r"), vbCrLf, "")
-                linuxLabel.Text = "内核版本：" + uname
+                linuxLabel.Text = "内核版本：" + Replace(SC("adb -s " + ConnDevice.Text + " shell uname -r"), vbCrLf, "")
             Catch
                 linuxLabel.Text = "内核版本：N/A"
             End Try
@@ -233,11 +232,9 @@ Partial Public Class Main
                 resoLabel.Text = "显示信息：N/A"
             End Try
             Try
-                Dim blockDevices As String
-                blockDevices = SC("adb -s " + ConnDevice.Text + " shell ls /dev/block")
                 ' Any "sda" entry in /dev/block is taken to mean UFS. Everything else is reported as
                 ' eMMC.
-                If blockDevices.Contains("sda") Then
+                If SC("adb -s " + ConnDevice.Text + " shell ls /dev/block").Contains("sda") Then
                     romLabel.Text = "闪存类型：UFS"
                 Else
                     romLabel.Text = "闪存类型：eMMC"

@@ -38,8 +38,6 @@ Module runCmd
        ByVal lpDirectory As String,
        ByVal nShowCmd As Integer) As IntPtr
     Public Sub JumpWeb(ByVal url As String)
-
-        Dim reValue As Long
         Shell("cmd /c start " & url, vbHide)
     End Sub
     Public Sub InputKeyevent(ByVal adbCommand As System.String, ByVal device As System.String)
@@ -96,9 +94,8 @@ Module runCmd
     Public Function Msgbox2(ByVal form As Form, ByVal title As String, ByVal content As String,
                             Optional ByVal okBtn As String = "确定", Optional ByVal cancel As Boolean = False, Optional ByVal noBtn As String = "取消") As String
         Dim dialog = New MaterialDialog(form, title, content, okBtn, cancel, noBtn)
-        Dim dialogResult As DialogResult = dialog.ShowDialog(form)
         ' Gives the DialogResult name, such as "OK", which callers compare as text.
-        Return dialogResult.ToString()
+        Return dialog.ShowDialog(form).ToString()
     End Function
 
     Public Sub SnackBar(ByVal form As Form, ByVal content As String, Optional ByVal duration As Integer = 3000)
@@ -107,17 +104,12 @@ Module runCmd
     End Sub
 
     Public Function WriteLog(ByVal op As String, ByVal pkg As String)
-        Dim log As String
         ' The leading newline puts each entry on its own line when entries are appended.
-        log = vbNewLine & Now.ToString("yyyy-MM-dd_HH:mm:ss") & "     " & op & "     " & pkg
-
-        Return log
+        Return vbNewLine & Now.ToString("yyyy-MM-dd_HH:mm:ss") & "     " & op & "     " & pkg
     End Function
     Public Sub CheckConnection(ByVal Form As Form)
-        Dim mode = runCmd.CurrentMode()
-
         Dim result As String
-        If mode = "nodevices" Then
+        If runCmd.CurrentMode() = "nodevices" Then
             result = runCmd.Msgbox2(Form, "未检测到设备", "连接教程可查看目录下【连接教程.bat】。点击【重新连接】重试", "重新连接", True, "退出软件")
             If result = "OK" Then
                 ' Keeps asking until a device is found; any answer other than OK ends the program.
