@@ -12,8 +12,6 @@ Imports Microsoft.VisualBasic.FileIO.FileSystem
 Partial Public Class Main
     Inherits MaterialSkin.Controls.MaterialForm
 
-    'Windows 窗体设计器所必需的
-
     Private Sub TimerDiag_Tick(sender As Object, e As EventArgs) Handles TimerDiag.Tick
         n = n + 1
         ' n keeps counting past 10, so the notice shows at most once per run. Clearing the saved
